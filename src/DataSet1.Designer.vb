@@ -1158,3 +1158,156 @@ Public Class DataSet1
         End Property
     End Class
 End Class
+
+Namespace DataSet1TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=9.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.Security.Permissions.HostProtectionAttribute(SharedState:=true, Synchronization:=true, ExternalProcessMgmt:=true, SelfAffectingProcessMgmt:=true)>  _
+    Partial Public Class PalmMasterTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "PalmMaster"
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("ChkBoxName", "ChkBoxName")
+            tableMapping.ColumnMappings.Add("Stts", "Stts")
+            tableMapping.ColumnMappings.Add("ImageName", "ImageName")
+            tableMapping.ColumnMappings.Add("Heading", "Heading")
+            tableMapping.ColumnMappings.Add("Desc", "Desc")
+            tableMapping.ColumnMappings.Add("HeadingH", "HeadingH")
+            tableMapping.ColumnMappings.Add("DescH", "DescH")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.SelectCommand = New Global.System.Data.SqlClient.SqlCommand
+            Me._adapter.SelectCommand.Connection = New Global.System.Data.SqlClient.SqlConnection(Global.Palm_Master.My.MySettings.Default.Palm1ConnectionString)
+            Me._adapter.SelectCommand.CommandText = "SELECT ID, ChkBoxName, Stts, ImageName, Heading, [Desc], HeadingH, DescH FROM Pal"& _ 
+                "mMaster WHERE Stts = 1 ORDER BY ID"
+            Me._adapter.SelectCommand.CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSet1.PalmMasterDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=9.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.Security.Permissions.HostProtectionAttribute(SharedState:=true, Synchronization:=true, ExternalProcessMgmt:=true, SelfAffectingProcessMgmt:=true)>  _
+    Partial Public Class HeaderInfoTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "HeaderInfo"
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("CompanyName", "CompanyName")
+            tableMapping.ColumnMappings.Add("Add1", "Add1")
+            tableMapping.ColumnMappings.Add("Add2", "Add2")
+            tableMapping.ColumnMappings.Add("LastPerson", "LastPerson")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.SelectCommand = New Global.System.Data.SqlClient.SqlCommand
+            Me._adapter.SelectCommand.Connection = New Global.System.Data.SqlClient.SqlConnection(Global.Palm_Master.My.MySettings.Default.Palm1ConnectionString)
+            Me._adapter.SelectCommand.CommandText = "SELECT ID, CompanyName, Add1, Add2, LastPerson FROM HeaderInfo"
+            Me._adapter.SelectCommand.CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DataSet1.HeaderInfoDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+End Namespace

@@ -14,7 +14,7 @@ Module Module1
     Public ds As DataSet
 
     Sub connect()
-        Dim conn As New SqlConnection("Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=Palm1;Integrated Security=True")
+        Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
         conn.Open()
     End Sub
     ''' <summary>
@@ -22,7 +22,7 @@ Module Module1
     ''' </summary>
     Sub executereaderx(ByVal s As String)
         Try
-            Dim conn As New SqlConnection("Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=Palm1;Integrated Security=True")
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
             Dim myCmdBill As New SqlCommand(s, conn)
             Dim myreaderBill As SqlDataReader
@@ -39,12 +39,64 @@ Module Module1
     ''' </summary>
     Sub executereader(ByVal s As String)
         Try
-            Dim conn As New SqlConnection("Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=Palm1;Integrated Security=True")
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
             Dim myCmdBill As New SqlCommand(s, conn)
             MyReader = myCmdBill.ExecuteReader
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Public Const BACKSPACE As Char = ChrW(8)
+
+    Sub executenonquery(ByVal s As String)
+        Try
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
+            conn.Open()
+            Dim myCmdBill As New SqlCommand(s, conn)
+            myCmdBill.ExecuteNonQuery()
+            conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Function execute_scalar(ByVal s As String) As Object
+        Try
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
+            conn.Open()
+            Dim myCmdBill As New SqlCommand(s, conn)
+            execute_scalar = myCmdBill.ExecuteScalar
+            conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            execute_scalar = Nothing
+        End Try
+    End Function
+
+    Sub entry_combo(ByVal s As String, ByVal combo As ComboBox)
+        Try
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
+            conn.Open()
+            Dim myCmdBill As New SqlCommand(s, conn)
+            Dim myreaderBill As SqlDataReader = myCmdBill.ExecuteReader
+            Do While myreaderBill.Read
+                combo.Items.Add(myreaderBill(0))
+            Loop
+            conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Sub Clear(ByVal frm As Control)
+        For Each ctl As Control In frm.Controls
+            If TypeOf ctl Is TextBoxBase Then
+                ctl.Text = ""
+            Else
+                Clear(ctl)
+            End If
+        Next
     End Sub
 End Module

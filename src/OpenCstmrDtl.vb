@@ -14,7 +14,7 @@ Public Class OpenCstmrDtl
                 End If
                 Me.Close()
                 Dim OFRM As Form
-                For Each OFRM In Me.MdiChildren
+                For Each OFRM In PalmMaster.MdiChildren
                     OFRM.Close()
                 Next
             Else

@@ -205,7 +205,7 @@ Public Class TF13
         Try
             Dim MBResult As String
 
-            MBResult = MsgBox("If You Close This Page, All Selected Mount Of Lower Mars Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            MBResult = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             If MBResult = vbYes Then
                 ' The pattern clears Stts on every row whose ImageName starts with N, not only N97
                 ' to N99.

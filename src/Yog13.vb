@@ -5,8 +5,7 @@
 ''' </summary>
 Public Class Yog13
     ''' <summary>
-    ''' Shows Yog12 inside the PalmMaster MDI parent. This form is not closed here, unlike with
-    ''' Next, so it stays open behind Yog12.
+    ''' Shows Yog12 inside the PalmMaster MDI parent, then closes this page, as Next does.
     ''' </summary>
     Private Sub BtnPrv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrv.Click
         Try
@@ -15,6 +14,7 @@ Public Class Yog13
             Yog12.MdiParent = PalmMaster
             Yog12.Show()
             Yog12.Focus()
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
