@@ -169,8 +169,8 @@ Public Class FateLine6
     Public Sub P17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles F41.Click
         Try
             ' The update runs only on the first click. Clicking an already chosen picture just
-            ' shows its text again. A choice is never undone here; only the close button clears
-            ' it.
+            ' shows its text again. A choice is never undone here; its tick box or the close
+            ' button clears it.
             If CF41.Checked = False Then
                 CF41.Checked = True : CF41.Visible = True
                 ' The update matches on ChkBoxName, but Load and the text lookup match on
@@ -380,6 +380,81 @@ Public Class FateLine6
             ElseIf msg = vbNo Then
                 Exit Sub
             End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Undoes the choice of F41: hides and unticks its box, removes the picture's border, clears
+    ''' the text and sets Stts back to No for CF41. CF42_Click to CF47_Click do the same for their
+    ''' own pair.
+    ''' </summary>
+    Private Sub CF41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF41.Click
+        Try
+            CF41.Visible = False : CF41.Checked = False : F41.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF41'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF42.Click
+        Try
+            CF42.Visible = False : CF42.Checked = False : F42.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF42'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF43.Click
+        Try
+            CF43.Visible = False : CF43.Checked = False : F43.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF43'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF44.Click
+        Try
+            CF44.Visible = False : CF44.Checked = False : F44.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF44'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF45.Click
+        Try
+            CF45.Visible = False : CF45.Checked = False : F45.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF45'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF46.Click
+        Try
+            CF46.Visible = False : CF46.Checked = False : F46.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF46'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CF47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF47.Click
+        Try
+            CF47.Visible = False : CF47.Checked = False : F47.BorderStyle = BorderStyle.None
+            lblHdng.Text = "" : RichTextBox1.Text = ""
+            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF47'")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
