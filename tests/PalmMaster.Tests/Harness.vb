@@ -61,6 +61,12 @@ Public Class Harness
         found.PerformClick()
     End Sub
 
+    ''' <summary>Clicks a control as the user would (a picture box or a tick box, which have no PerformClick).</summary>
+    Public Shared Sub Press(ctl As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+        Pump(50)
+    End Sub
+
     Private Shared Sub modalTimer_Tick(sender As Object, e As EventArgs) Handles modalTimer.Tick
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If box Is Nothing OrElse answers.Count = 0 Then Return
