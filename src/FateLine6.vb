@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 ''' <summary>
 ''' Fate line page with pictures F41 to F47. Each picture has a hidden checkbox CF41 to CF47 that
 ''' appears and is ticked once that picture is chosen. Each choice is stored as Stts in PalmMaster.
@@ -386,75 +387,21 @@ Public Class FateLine6
     End Sub
 
     ''' <summary>
-    ''' Undoes the choice of F41: hides and unticks its box, removes the picture's border, clears
-    ''' the text and sets Stts back to No for CF41. CF42_Click to CF47_Click do the same for their
-    ''' own pair.
+    ''' Undoes the choice of the clicked box CF41 to CF47: hides and unticks it, removes the border
+    ''' of its picture (F41 for CF41), clears the text and sets Stts back to No for its row.
     ''' </summary>
-    Private Sub CF41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF41.Click
+    Private Sub CF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF41.Click, CF42.Click, CF43.Click, CF44.Click, CF45.Click, CF46.Click, CF47.Click
         Try
-            CF41.Visible = False : CF41.Checked = False : F41.BorderStyle = BorderStyle.None
+            Dim box As CheckBox = sender
+            box.Visible = False : box.Checked = False
+            CType(Me.Controls(box.Name.Substring(1)), PictureBox).BorderStyle = BorderStyle.None
             lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF41'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF42.Click
-        Try
-            CF42.Visible = False : CF42.Checked = False : F42.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF42'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF43.Click
-        Try
-            CF43.Visible = False : CF43.Checked = False : F43.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF43'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF44.Click
-        Try
-            CF44.Visible = False : CF44.Checked = False : F44.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF44'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF45.Click
-        Try
-            CF45.Visible = False : CF45.Checked = False : F45.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF45'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF46.Click
-        Try
-            CF46.Visible = False : CF46.Checked = False : F46.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF46'")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-    End Sub
-
-    Private Sub CF47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CF47.Click
-        Try
-            CF47.Visible = False : CF47.Checked = False : F47.BorderStyle = BorderStyle.None
-            lblHdng.Text = "" : RichTextBox1.Text = ""
-            executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CF47'")
+            Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
+            conn.Open()
+            Dim cmd As New SqlCommand("update PalmMaster Set Stts=No Where ChkBoxName = @name", conn)
+            cmd.Parameters.AddWithValue("@name", box.Name)
+            cmd.ExecuteNonQuery()
+            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
