@@ -82,14 +82,13 @@ Partial Class HelpH_
         '
         'lineHdng
         '
-        Me.lineHdng.AutoSize = True
         Me.lineHdng.BackColor = System.Drawing.Color.Bisque
         Me.lineHdng.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lineHdng.Font = New System.Drawing.Font("FS Hindi", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lineHdng.ForeColor = System.Drawing.Color.Gray
         Me.lineHdng.Location = New System.Drawing.Point(5, 5)
         Me.lineHdng.Name = "lineHdng"
-        Me.lineHdng.Size = New System.Drawing.Size(99, 23)
+        Me.lineHdng.Size = New System.Drawing.Size(680, 23)
         Me.lineHdng.TabIndex = 62
         Me.lineHdng.Text = "Help Of Lines"
         '
