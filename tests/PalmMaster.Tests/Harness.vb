@@ -88,6 +88,7 @@ Public Class Harness
     Friend Shared Function Start() As PalmMaster
         Messages.Clear()
         answers.Clear()
+        If modalTimer IsNot Nothing Then modalTimer.Stop()
         Module1.executenonquery("update PalmMaster set Stts=0; delete from PrintMaster; delete from PersonInfo; " &
             "update Lnguge set Lang='English' where id=1; update LastPerson set ID=' ', PrsnName=' ', PrsnCity=' ', PrsnAdd=' ' where TtlId=3; " &
             "update HeaderInfo set CompanyName='Company Name', Add1='Address Line 1', Add2='Address Line 2', LastPerson=' ' where ID=1")
