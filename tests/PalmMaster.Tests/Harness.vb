@@ -61,6 +61,11 @@ Public Class Harness
         found.PerformClick()
     End Sub
 
+    ''' <summary>A control or menu item of a form, by its designer name.</summary>
+    Public Shared Function Member(owner As Object, name As String) As Object
+        Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(owner)
+    End Function
+
     ''' <summary>Clicks a control as the user would (a picture box or a tick box, which have no PerformClick).</summary>
     Public Shared Sub Press(ctl As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})

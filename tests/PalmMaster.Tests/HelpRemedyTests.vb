@@ -3,10 +3,6 @@ Imports Palm_Master
 <TestFixture>
 Public Class HelpRemedyTests
 
-    Private Shared Function Item(main As PalmMaster, name As String) As ToolStripMenuItem
-        Return GetType(PalmMaster).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
-    End Function
-
     ''' <summary>Checks the open help form of the given type: heading, text and front panel of row id, and Label2.</summary>
     Private Shared Sub AssertHelp(Of T As Form)(main As PalmMaster, id As Integer, panel As String, lang As String)
         Dim frm = main.MdiChildren.OfType(Of T)().Single()
@@ -18,8 +14,8 @@ Public Class HelpRemedyTests
 
     Private Shared Sub AssertRemedy(main As PalmMaster, q As String, lang As String)
         Dim frm = main.MdiChildren.OfType(Of Remedy)().Single()
-        Assert.That(frm.Label1.Text, [Is].EqualTo(Item(main, q).Text))
-        Assert.That(frm.richHlpTxt.Text, [Is].EqualTo(Harness.Scalar("select R_A_" & lang & " from Rmdy where R_Q_" & lang & "='" & Item(main, q).Text & "'")))
+        Assert.That(frm.Label1.Text, [Is].EqualTo(CType(Harness.Member(main, q), ToolStripMenuItem).Text))
+        Assert.That(frm.richHlpTxt.Text, [Is].EqualTo(Harness.Scalar("select R_A_" & lang & " from Rmdy where R_Q_" & lang & "='" & CType(Harness.Member(main, q), ToolStripMenuItem).Text & "'")))
         Assert.That(frm.cb1.Checked, [Is].True)
     End Sub
 
@@ -36,13 +32,13 @@ Public Class HelpRemedyTests
     <Apartment(Threading.ApartmentState.STA)>
     Public Sub HelpItemShowsItsRowInEnglishThenInHindi(name As String, id As Integer, panel As String)
         Dim main = Harness.Start()
-        Item(main, name).PerformClick()
+        CType(Harness.Member(main, name), ToolStripMenuItem).PerformClick()
         Harness.Pump()
-        Assert.That(Item(main, name).Text, [Is].EqualTo(Harness.Scalar("select LineNameE from tblHlp where ID=" & id)))
+        Assert.That(CType(Harness.Member(main, name), ToolStripMenuItem).Text, [Is].EqualTo(Harness.Scalar("select LineNameE from tblHlp where ID=" & id)))
         AssertHelp(Of Help_)(main, id, panel, "E")
         main.MdiChildren.OfType(Of Help_)().Single().BtnClose.PerformClick()
         main.HindiToolStripMenuItem.PerformClick()
-        Item(main, name).PerformClick()
+        CType(Harness.Member(main, name), ToolStripMenuItem).PerformClick()
         Harness.Pump()
         AssertHelp(Of HelpH_)(main, id, panel, "H")
         Assert.That(main.MdiChildren.OfType(Of Help_)().Any(), [Is].False)
@@ -53,7 +49,7 @@ Public Class HelpRemedyTests
     Public Sub EachRemedyShowsItsTextAndSelectsItsIdForPrint(<Range(1, 19)> n As Integer)
         Dim main = Harness.Start()
         Dim q = "q" & n
-        Item(main, q).PerformClick()
+        CType(Harness.Member(main, q), ToolStripMenuItem).PerformClick()
         Harness.Pump()
         AssertRemedy(main, q, "E")
         Assert.That(Harness.Scalar("select ID from PalmMaster where Stts=1"), [Is].EqualTo(931 + n))
@@ -61,7 +57,7 @@ Public Class HelpRemedyTests
         Assert.That(main.Label3.Text, [Is].EqualTo(CStr(931 + n)))
         main.MdiChildren.OfType(Of Remedy)().Single().BtnClose.PerformClick()
         main.HindiToolStripMenuItem.PerformClick()
-        Item(main, q).PerformClick()
+        CType(Harness.Member(main, q), ToolStripMenuItem).PerformClick()
         Harness.Pump()
         AssertRemedy(main, q, "H")
         Assert.That(Harness.Messages, [Is].Empty)

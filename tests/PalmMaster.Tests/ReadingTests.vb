@@ -3,11 +3,6 @@ Imports Palm_Master
 <TestFixture>
 Public Class ReadingTests
 
-    ''' <summary>A control or menu item of a form, by its designer name.</summary>
-    Private Shared Function Member(owner As Object, name As String) As Object
-        Return owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(owner)
-    End Function
-
     ''' <summary>The reading screen of that name open inside PalmMaster, or Nothing.</summary>
     Private Shared Function Screen(main As PalmMaster, name As String) As Form
         Return main.MdiChildren.FirstOrDefault(Function(c) c.GetType().Name = name AndAlso Not c.IsDisposed)
@@ -18,7 +13,7 @@ Public Class ReadingTests
     End Function
 
     Private Shared Function Open(main As PalmMaster, menuItem As String, name As String) As Form
-        DirectCast(Member(main, menuItem), ToolStripMenuItem).PerformClick()
+        DirectCast(Harness.Member(main, menuItem), ToolStripMenuItem).PerformClick()
         Harness.Pump()
         Dim form = Screen(main, name)
         Assert.That(form, [Is].Not.Null, menuItem & " did not open " & name & " inside PalmMaster")
@@ -55,12 +50,12 @@ Public Class ReadingTests
     Public Sub SelectMenuItemOpensItsScreenWherePickShowsTextUntickClearsAndNextPages(menuItem As String, first As String, picture As String, box As String, imageName As String, heading As String, nextScreen As String)
         Dim main = Harness.Start()
         Dim form = Open(main, menuItem, first)
-        Dim tick = DirectCast(Member(form, box), CheckBox)
-        Dim lblHdng = DirectCast(Member(form, "lblHdng"), Label)
-        Dim text = DirectCast(Member(form, "RichTextBox1"), RichTextBox)
+        Dim tick = DirectCast(Harness.Member(form, box), CheckBox)
+        Dim lblHdng = DirectCast(Harness.Member(form, "lblHdng"), Label)
+        Dim text = DirectCast(Harness.Member(form, "RichTextBox1"), RichTextBox)
         Assert.That(tick.Visible, [Is].False)
 
-        Harness.Press(DirectCast(Member(form, picture), Control))
+        Harness.Press(DirectCast(Harness.Member(form, picture), Control))
         Assert.That(Selected(imageName), [Is].True)
         Assert.That(tick.Checked AndAlso tick.Visible, [Is].True)
         Assert.That(lblHdng.Text, [Is].EqualTo(heading & " :-"))
@@ -71,7 +66,7 @@ Public Class ReadingTests
         Assert.That(tick.Checked OrElse tick.Visible, [Is].False)
         Assert.That(lblHdng.Text & text.Text, [Is].Empty)
 
-        DirectCast(Member(form, "btnNxt"), Button).PerformClick()
+        DirectCast(Harness.Member(form, "btnNxt"), Button).PerformClick()
         Harness.Pump()
         Assert.That(Screen(main, nextScreen), [Is].Not.Null)
     End Sub
@@ -88,7 +83,7 @@ Public Class ReadingTests
         Module1.executenonquery("update PalmMaster set Stts=1 where ImageName in ('" & String.Join("','", rows) & "')")
         Dim form = Open(main, menuItem, screenName)
         Harness.Answer("Yes")
-        DirectCast(Member(form, "BtnClose"), Button).PerformClick()
+        DirectCast(Harness.Member(form, "BtnClose"), Button).PerformClick()
         Harness.Pump()
         Assert.That(Screen(main, screenName), [Is].Null)
         For Each row In rows
@@ -100,10 +95,10 @@ Public Class ReadingTests
     Public Sub ASelectionIsTickedOnLoadWhenTheScreenIsOpenedAgainAndAfterPrev()
         Dim main = Harness.Start()
         Dim form = Open(main, "HeartLineToolStripMenuItem1", "HeadLine1")
-        Harness.Press(DirectCast(Member(form, "H2"), Control))
-        DirectCast(Member(form, "btnNxt"), Button).PerformClick()
+        Harness.Press(DirectCast(Harness.Member(form, "H2"), Control))
+        DirectCast(Harness.Member(form, "btnNxt"), Button).PerformClick()
         Harness.Pump()
-        DirectCast(Member(Screen(main, "HeadLine2"), "BtnPrv"), Button).PerformClick()
+        DirectCast(Harness.Member(Screen(main, "HeadLine2"), "BtnPrv"), Button).PerformClick()
         Harness.Pump()
         Dim back = Screen(main, "HeadLine1")
         ShowsOnlyH2Ticked(back, form)
@@ -114,9 +109,9 @@ Public Class ReadingTests
 
     Private Shared Sub ShowsOnlyH2Ticked(form As Form, before As Form)
         Assert.That(form, [Is].Not.SameAs(before), "a new HeadLine1 was loaded")
-        Dim ch2 = DirectCast(Member(form, "CH2"), CheckBox)
+        Dim ch2 = DirectCast(Harness.Member(form, "CH2"), CheckBox)
         Assert.That(ch2.Checked AndAlso ch2.Visible, [Is].True)
-        Assert.That(DirectCast(Member(form, "CH1"), CheckBox).Visible, [Is].False)
+        Assert.That(DirectCast(Harness.Member(form, "CH1"), CheckBox).Visible, [Is].False)
     End Sub
 
     <Test, Apartment(Threading.ApartmentState.STA)>
@@ -125,8 +120,8 @@ Public Class ReadingTests
         main.HindiToolStripMenuItem.PerformClick()
         Assert.That(main.rbHindi.Checked, [Is].True)
         Dim form = Open(main, "HeartLineToolStripMenuItem1", "HeadLine1")
-        Harness.Press(DirectCast(Member(form, "H1"), Control))
-        Assert.That(DirectCast(Member(form, "lblHdng"), Label).Text, [Is].EqualTo("Hindi: Head Line H1"))
-        Assert.That(DirectCast(Member(form, "RichTextBox1"), RichTextBox).Text, [Is].EqualTo(Harness.Scalar("select DescH from PalmMaster where ImageName='H1'")))
+        Harness.Press(DirectCast(Harness.Member(form, "H1"), Control))
+        Assert.That(DirectCast(Harness.Member(form, "lblHdng"), Label).Text, [Is].EqualTo("Hindi: Head Line H1"))
+        Assert.That(DirectCast(Harness.Member(form, "RichTextBox1"), RichTextBox).Text, [Is].EqualTo(Harness.Scalar("select DescH from PalmMaster where ImageName='H1'")))
     End Sub
 End Class
