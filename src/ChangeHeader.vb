@@ -49,8 +49,8 @@ Public Class ChangeHeader
     Dim gg As Integer
     Private Sub tbName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress
         Try
-            ' An apostrophe keystroke is swapped for BACKSPACE, so it never reaches the box.
-            If e.KeyChar = "'" Then e.KeyChar = BACKSPACE
+            ' An apostrophe keystroke is marked handled, so it never reaches the box.
+            If e.KeyChar = "'" Then e.Handled = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -58,7 +58,7 @@ Public Class ChangeHeader
 
     Private Sub tbAdd1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbAdd1.KeyPress
         Try
-            If e.KeyChar = "'" Then e.KeyChar = BACKSPACE
+            If e.KeyChar = "'" Then e.Handled = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -66,7 +66,7 @@ Public Class ChangeHeader
 
     Private Sub tbAdd2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbAdd2.KeyPress
         Try
-            If e.KeyChar = "'" Then e.KeyChar = BACKSPACE
+            If e.KeyChar = "'" Then e.Handled = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -129,9 +129,9 @@ Public Class CstmrDtl
 
     Private Sub tbName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress
         Try
-            ' A typed apostrophe is swapped for BACKSPACE.
+            ' A typed apostrophe is marked handled, so it never reaches the box.
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -141,7 +141,7 @@ Public Class CstmrDtl
     Private Sub tbCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbCity.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -151,7 +151,7 @@ Public Class CstmrDtl
     Private Sub tbAdd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbAdd.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -98,7 +98,7 @@ Public Class DltCstmrDtl
     Private Sub tbName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -107,7 +107,7 @@ Public Class DltCstmrDtl
     Private Sub tbCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbCity.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -116,7 +116,7 @@ Public Class DltCstmrDtl
     Private Sub tbAdd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbAdd.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

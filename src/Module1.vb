@@ -48,8 +48,6 @@ Module Module1
         End Try
     End Sub
 
-    Public Const BACKSPACE As Char = ChrW(8)
-
     Sub executenonquery(ByVal s As String)
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)

@@ -73,7 +73,7 @@ Public Class OpenCstmrDtl
     Private Sub tbName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -83,7 +83,7 @@ Public Class OpenCstmrDtl
     Private Sub tbCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbCity.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -93,7 +93,7 @@ Public Class OpenCstmrDtl
     Private Sub tbAdd_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbAdd.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = BACKSPACE
+                e.Handled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

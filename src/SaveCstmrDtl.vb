@@ -104,7 +104,7 @@ Public Class SaveCstmrDtl
     Private Sub tbName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress, ComboBox1.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
 
             End If
 
@@ -118,7 +118,7 @@ Public Class SaveCstmrDtl
     Private Sub tbCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbCity.KeyPress
         Try
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
             End If
 
         Catch ex As Exception
@@ -131,7 +131,7 @@ Public Class SaveCstmrDtl
         Try
 
             If e.KeyChar = "'" Then
-                e.KeyChar = CChar(BACKSPACE)
+                e.Handled = True
 
             End If
 
