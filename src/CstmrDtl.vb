@@ -92,12 +92,17 @@ Public Class CstmrDtl
             ' existing item.
             executereader("select * from LastPerson where TtlId=3")
             If MyReader.Read Then
+                ' The LastPerson values are read before Text is set, because SelectedIndexChanged
+                ' reuses the shared reader.
+                Dim lpName As Object = MyReader("PrsnName")
+                Dim lpCity As Object = MyReader("PrsnCity")
+                Dim lpAdd As Object = MyReader("PrsnAdd")
                 ComboBox1.Text = MyReader("Id")
                 ' These lines run after any SelectedIndexChanged raised by setting Text, so the
                 ' LastPerson values are what stay in the boxes.
-                tbName.Text = MyReader("PrsnName")
-                tbCity.Text = MyReader("PrsnCity")
-                tbAdd.Text = MyReader("PrsnAdd")
+                tbName.Text = lpName
+                tbCity.Text = lpCity
+                tbAdd.Text = lpAdd
                 Button1.Focus()
             End If
 

@@ -26,12 +26,17 @@ Public Class DltCstmrDtl
             ' Prefills the window with the customer last worked on, if there is one.
             Call executereader("select * from LastPerson where TtlId=3")
             If MyReader.Read Then
+                ' The LastPerson values are read before Text is set, because SelectedIndexChanged
+                ' reuses the shared reader.
+                Dim lpName As Object = MyReader("PrsnName")
+                Dim lpCity As Object = MyReader("PrsnCity")
+                Dim lpAdd As Object = MyReader("PrsnAdd")
                 ' On a drop-down list, Text only takes an ID already in the list, so the list must
                 ' be filled first.
                 Me.ComboBox1.Text = MyReader("Id")
-                Me.tbName.Text = MyReader("PrsnName")
-                Me.tbCity.Text = MyReader("PrsnCity")
-                Me.tbAdd.Text = MyReader("PrsnAdd")
+                Me.tbName.Text = lpName
+                Me.tbCity.Text = lpCity
+                Me.tbAdd.Text = lpAdd
                 Me.Button1.Focus()
             End If
         Catch ex As Exception

@@ -46,10 +46,15 @@ Public Class OpenCstmrDtl
             entry_combo("select id from PersonInfo", ComboBox1)
             executereader("select * from LastPerson where TtlId=3")
             If MyReader.Read Then
+                ' The LastPerson values are read before Text is set, because SelectedIndexChanged
+                ' reuses the shared reader.
+                Dim lpName As Object = MyReader("PrsnName")
+                Dim lpCity As Object = MyReader("PrsnCity")
+                Dim lpAdd As Object = MyReader("PrsnAdd")
                 ComboBox1.Text = MyReader("Id")
-                tbName.Text = MyReader("PrsnName")
-                tbCity.Text = MyReader("PrsnCity")
-                tbAdd.Text = MyReader("PrsnAdd")
+                tbName.Text = lpName
+                tbCity.Text = lpCity
+                tbAdd.Text = lpAdd
                 Button1.Focus()
             End If
         Catch ex As Exception
