@@ -98,6 +98,7 @@ Public Class DltCstmrDtl
             Me.ComboBox1.Items.Clear()
             Call entry_combo("select id from PersonInfo", Me.ComboBox1)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub tbName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress

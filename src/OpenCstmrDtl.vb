@@ -23,7 +23,7 @@ Public Class OpenCstmrDtl
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
