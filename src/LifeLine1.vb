@@ -193,7 +193,7 @@ Public Class LifeLine1
     End Sub
 
     Private Sub PictureBox3_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P3.MouseLeave
-        P3.Cursor = Cursors.Hand
+        P3.Cursor = Cursors.Default
     End Sub
 
     Private Sub PictureBox7_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P4.MouseHover
