@@ -201,7 +201,7 @@ Public Class LifeLine5
     End Sub
     Private Sub PictureBox3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles P35.MouseLeave
 
-        P35.Cursor = Cursors.Hand
+        P35.Cursor = Cursors.Default
 
     End Sub
     
