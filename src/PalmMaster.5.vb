@@ -422,14 +422,13 @@ Partial Public Class PalmMaster
 
     Private Sub NewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem1.Click
         Try
-            ' Cleared before the question, so nme stays empty even when the user answers No.
-            nme = ""
             ' Starting a new person discards the current selections, so the user is asked only
             ' when some row is selected.
             If execute_scalar("select count(*) from PalmMaster where Stts=Yes") > 0 Then
                 Select Case MsgBox("All Selected Lines Will Be Remove ! Do You Wish To Continue !", MsgBoxStyle.YesNo)
 
                     Case vbYes
+                        nme = ""
                         wait.Show()
                         Me.Text = "Palm Master"
                         ' Clears every selection flag and the header's last person before the
@@ -447,6 +446,7 @@ Partial Public Class PalmMaster
                         Exit Sub
                 End Select
             Else
+                nme = ""
                 ' A title other than "Palm Master" is taken to mean a record is open. The title,
                 ' the header's last person and the open child forms are reset before a new name is
                 ' asked.
@@ -465,6 +465,8 @@ Partial Public Class PalmMaster
 
             End If
         Catch ex As Exception
+            wait.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
