@@ -229,7 +229,7 @@ Partial Class Triangles1
         '
         'T7
         '
-        Me.T7.Image = Global.Palm_Master.My.Resources.Resources.Z8
+        Me.T7.Image = Global.Palm_Master.My.Resources.Resources.Z7
         Me.T7.Location = New System.Drawing.Point(375, 210)
         Me.T7.Name = "T7"
         Me.T7.Size = New System.Drawing.Size(140, 197)

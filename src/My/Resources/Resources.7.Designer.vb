@@ -946,6 +946,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property Z7() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("Z7", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property Z8() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Z8", resourceCulture)
