@@ -230,7 +230,7 @@ Partial Class TypeOfHand1
         '
         'Y7
         '
-        Me.Y7.Image = My.Resources.Resources.Typ8
+        Me.Y7.Image = My.Resources.Resources.Typ6
         Me.Y7.Location = New System.Drawing.Point(375, 210)
         Me.Y7.Name = "Y7"
         Me.Y7.Size = New System.Drawing.Size(139, 197)
