@@ -125,6 +125,9 @@ Public Class TypeOfHand2
             Y9.BorderStyle = BorderStyle.Fixed3D
             Y10.BorderStyle = BorderStyle.None
             Y11.BorderStyle = BorderStyle.None
+            y12.BorderStyle = BorderStyle.None
+            y13.BorderStyle = BorderStyle.None
+            y14.BorderStyle = BorderStyle.None
             ' Cleared before the query so that a picture with no row leaves both boxes empty
             ' instead of keeping the previous picture's text.
             lblHdng.Text = ""
@@ -161,6 +164,9 @@ Public Class TypeOfHand2
             Y10.BorderStyle = BorderStyle.Fixed3D
             Y9.BorderStyle = BorderStyle.None
             Y11.BorderStyle = BorderStyle.None
+            y12.BorderStyle = BorderStyle.None
+            y13.BorderStyle = BorderStyle.None
+            y14.BorderStyle = BorderStyle.None
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'Y10'")
@@ -191,6 +197,9 @@ Public Class TypeOfHand2
             Y11.BorderStyle = BorderStyle.Fixed3D
             Y10.BorderStyle = BorderStyle.None
             Y9.BorderStyle = BorderStyle.None
+            y12.BorderStyle = BorderStyle.None
+            y13.BorderStyle = BorderStyle.None
+            y14.BorderStyle = BorderStyle.None
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'Y11'")
