@@ -227,8 +227,8 @@ Public Class FateLine1
                 ' language takes effect only on the next picture click, not on the text already
                 ' shown.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -236,8 +236,8 @@ Public Class FateLine1
                 Else
                     ' Hindi text uses the FS Hindi font at a larger size. Both the label and the
                     ' text box are switched, so the two always match the language.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -275,13 +275,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F2'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -316,13 +316,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F3'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -358,13 +358,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F4'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -399,13 +399,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F5'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -441,13 +441,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F6'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -482,13 +482,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F7'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -523,13 +523,13 @@ Public Class FateLine1
             executereader("Select * From PalmMaster Where ImageName = 'F8'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 

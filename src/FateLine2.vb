@@ -242,8 +242,8 @@ Public Class FateLine2
                 ' PalmMaster changes only the next picture clicked; the text already shown is not
                 ' refreshed.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' The English heading gets the " :-" suffix, while the Hindi heading below is
                     ' shown as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -252,8 +252,8 @@ Public Class FateLine2
                     ' The Hindi text is shown in the FS Hindi font at size 11. If that font is not
                     ' installed, GDI+ substitutes another font and the text may not read
                     ' correctly.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -289,13 +289,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F10'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -331,13 +331,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F11'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -373,13 +373,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F12'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -415,13 +415,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F13'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -457,13 +457,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F14'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -499,13 +499,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F15'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -541,13 +541,13 @@ Public Class FateLine2
             executereader("Select * From PalmMaster Where ImageName = 'F16'")
             If MyReader.Read() = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 

@@ -208,16 +208,16 @@ Public Class FateLine3
                 ' The language comes from rbEnglish on the PalmMaster parent form. Any other
                 ' choice falls through to the Hindi columns.
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. HeadingH is shown as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
                     ' Hindi text uses the FS Hindi font at 11 points, against 9 points for
                     ' English.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -246,13 +246,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F18'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -281,13 +281,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F19'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -316,13 +316,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F20'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -351,13 +351,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F21'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -386,13 +386,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F22'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -421,13 +421,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F23'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -456,13 +456,13 @@ Public Class FateLine3
             executereader("Select * From PalmMaster Where ImageName = 'F24'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

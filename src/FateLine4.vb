@@ -220,16 +220,16 @@ Public Class FateLine4
                 If PalmMaster.rbEnglish.Checked = True Then
                     ' Both fonts are set on every click so that an English click after a Hindi one
                     ' goes back to Arial 9.
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" ending; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' The Hindi columns are shown in the "FS Hindi" font at size 11.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -262,13 +262,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F26'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -301,13 +301,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F27'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -340,13 +340,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F28'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -379,13 +379,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F29'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -418,13 +418,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F30'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -457,13 +457,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F31'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -496,13 +496,13 @@ Public Class FateLine4
             executereader("Select * From PalmMaster Where ImageName = 'F32'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

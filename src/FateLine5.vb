@@ -226,15 +226,15 @@ Public Class FateLine5
                 If PalmMaster.rbEnglish.Checked = True Then
                     ' The font is reset on every click because the previous click may have left
                     ' the other language's font in place.
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the suffix, so a heading of Fate Line shows as
                     ' "Fate Line :-". The Hindi heading is shown as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -269,13 +269,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F34'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -310,13 +310,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F35'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -351,13 +351,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F36'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -392,13 +392,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F37'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -433,13 +433,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F38'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -474,13 +474,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F39'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 
@@ -515,13 +515,13 @@ Public Class FateLine5
             executereader("Select * From PalmMaster Where ImageName = 'F40'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
 

@@ -194,7 +194,7 @@ Public Class FateLine6
                 ' The language comes from the radio button on the PalmMaster form at click time.
                 ' Switching the language does not refresh text that is already shown.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     ' English headings get " :-" appended, so a Heading of "Long line" shows as
                     ' "Long line :-". Hindi headings are shown as stored.
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
@@ -202,7 +202,7 @@ Public Class FateLine6
                 Else
                     ' Hindi text is shown in the FS Hindi font at 11 points. Without that font
                     ' installed, the DescH text does not display as intended.
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -225,11 +225,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F42'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -251,11 +251,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F43'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -276,11 +276,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F44'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -301,11 +301,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F45'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -326,11 +326,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F46'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -352,11 +352,11 @@ Public Class FateLine6
             executereader("Select * From PalmMaster Where ImageName = 'F47'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!) : RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " " & ":-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!) : RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -216,8 +216,8 @@ Public Class HeadLine1
                 ' The language is read from the parent's radio button on each click, so a language
                 ' change shows only after the next picture click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -225,8 +225,8 @@ Public Class HeadLine1
                 Else
                     ' Hindi text uses the FS Hindi font at 11 points. If that font is missing,
                     ' Windows Forms falls back to a default font.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -263,13 +263,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -302,13 +302,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -341,13 +341,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -380,13 +380,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -418,13 +418,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -456,13 +456,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -495,13 +495,13 @@ Public Class HeadLine1
 
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -245,16 +245,16 @@ Public Class HeadLine2
                 ' The language is read from the main form at click time. A language change applies
                 ' the next time a picture is clicked.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' The Hindi columns are shown in the FS Hindi font at 11 pt, larger than the 9
                     ' pt Arial used for English.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -297,13 +297,13 @@ Public Class HeadLine2
             rdH10 = MyReader.Read()
             If rdH10 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -344,13 +344,13 @@ Public Class HeadLine2
             rdH11 = MyReader.Read()
             If rdH11 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -391,13 +391,13 @@ Public Class HeadLine2
             rdH12 = MyReader.Read()
             If rdH12 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -437,13 +437,13 @@ Public Class HeadLine2
             rdH13 = MyReader.Read()
             If rdH13 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -483,13 +483,13 @@ Public Class HeadLine2
             rdH14 = MyReader.Read()
             If rdH14 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -529,13 +529,13 @@ Public Class HeadLine2
             rdH15 = MyReader.Read()
             If rdH15 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -575,13 +575,13 @@ Public Class HeadLine2
             rdH16 = MyReader.Read()
             If rdH16 = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -230,8 +230,8 @@ Public Class HeadLine3
                 ' the click. Switching language there changes only what the next click shows, not
                 ' the text already displayed.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
@@ -239,8 +239,8 @@ Public Class HeadLine3
                 Else
                     ' The Hindi columns HeadingH and DescH are shown in FS Hindi at 11 points
                     ' instead of Arial at 9.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -270,13 +270,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H18'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -307,13 +307,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H19'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -343,13 +343,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H20'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -379,13 +379,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H21'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -415,13 +415,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H22'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -451,13 +451,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H23'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -487,13 +487,13 @@ Public Class HeadLine3
             executereader("Select * From PalmMaster Where ImageName = 'H24'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -215,8 +215,8 @@ Public Class HeadLine4
                 ' The language is read from PalmMaster at click time. Switching languages does not
                 ' refresh text already shown until a shape is clicked again.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -224,8 +224,8 @@ Public Class HeadLine4
                 Else
                     ' Hindi text uses the FS Hindi font at 11 points in both the heading and the
                     ' description. The English branch uses Arial at 9.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -260,13 +260,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H26'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -300,13 +300,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H27'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -340,13 +340,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H28'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -380,13 +380,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H29'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -420,13 +420,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H30'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -460,13 +460,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H31'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -500,13 +500,13 @@ Public Class HeadLine4
             executereader("Select * From PalmMaster Where ImageName = 'H32'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

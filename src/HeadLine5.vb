@@ -245,14 +245,14 @@ Public Class HeadLine5
                     ' The font is set on every click because it stays on the control. Without
                     ' this, the Hindi font would carry over into English text, and the other way
                     ' round.
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -286,13 +286,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H34'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -326,13 +326,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H35'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -366,13 +366,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H36'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -407,13 +407,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H37'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -448,13 +448,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H38'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -489,13 +489,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H39'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -530,13 +530,13 @@ Public Class HeadLine5
             executereader("Select * From PalmMaster Where ImageName = 'H40'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

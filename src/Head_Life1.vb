@@ -235,8 +235,8 @@ Public Class Head_Life1
                 ' The language is read from the main form on each click, so switching it while
                 ' this screen is open takes effect at the next pick.
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
@@ -244,8 +244,8 @@ Public Class Head_Life1
                 Else
                     ' Hindi text uses the FS Hindi font at 11 points; the English columns use
                     ' Arial at 9.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -278,13 +278,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L2'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -317,13 +317,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L3'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -356,13 +356,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L4'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -394,13 +394,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L5'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -433,13 +433,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L6'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -472,13 +472,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L7'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -511,13 +511,13 @@ Public Class Head_Life1
             executereader("Select * From PalmMaster Where ImageName = 'H_L8'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -203,8 +203,8 @@ Public Class Head_Life2
                 ' The language is read from the parent form on every click, and the fonts are set
                 ' each time, because the user can switch language between clicks.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader!Heading & " :-"
@@ -212,8 +212,8 @@ Public Class Head_Life2
                 Else
                     ' Hindi text is read from the HeadingH and DescH columns and drawn in the "FS
                     ' Hindi" font at size 11, against Arial 9 for English.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -242,13 +242,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L10'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -277,13 +277,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L11'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -312,13 +312,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L12'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -347,13 +347,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L13'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -382,13 +382,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L14'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If
@@ -417,13 +417,13 @@ Public Class Head_Life2
             executereader("Select * From PalmMaster Where ImageName = 'H_L15'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader!Heading & " :-"
                     RichTextBox1.Text = MyReader!Desc
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader!HeadingH
                     RichTextBox1.Text = MyReader!DescH
                 End If

@@ -239,16 +239,16 @@ Public Class HeartLine1
                 ' shows on the next picture click. Fonts are set every time because the previous
                 ' click may have left the other language's font in place.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -286,14 +286,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR2'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -326,14 +326,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR3'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -366,14 +366,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR4'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -406,14 +406,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR5'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -446,14 +446,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR6'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -486,14 +486,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR7'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -526,14 +526,14 @@ Public Class HeartLine1
             executereader("Select * From PalmMaster Where ImageName = 'HR8'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
 
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -206,16 +206,16 @@ Public Class HeartLine4
                 ' The language comes from the parent form at the moment of the click. Switching
                 ' language does not redraw text already shown until a picture is clicked again.
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' If this font is not installed, .NET silently uses a default family, and the
                     ' Hindi text is drawn in that.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -247,13 +247,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR26'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -285,13 +285,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR27'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -323,13 +323,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR28'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -361,13 +361,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR29'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -399,13 +399,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR30'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -437,13 +437,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR31'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -475,13 +475,13 @@ Public Class HeartLine4
             executereader("Select * From PalmMaster Where ImageName = 'HR32'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

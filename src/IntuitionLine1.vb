@@ -217,15 +217,15 @@ Public Class IntuitionLine1
                     ' Both fonts are set on every click because the previous click may have left
                     ' the Hindi font in place. English uses Arial 9 and appends " :-" to the
                     ' heading.
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' The Hindi columns HeadingH and DescH are shown in "FS Hindi" at 11 point,
                     ' with no suffix on the heading.
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -259,13 +259,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I2'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -298,13 +298,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I3'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -337,13 +337,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I4'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -376,13 +376,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I5'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -415,13 +415,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I6'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -454,13 +454,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I7'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -493,13 +493,13 @@ Public Class IntuitionLine1
             executereader("Select * From PalmMaster Where ImageName = 'I8'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -149,15 +149,15 @@ Public Class LifeLine1
                 If PalmMaster.rbEnglish.Checked = True Then
                     ' The font is set on every click because the Hindi branch changes it to FS
                     ' Hindi 11 and the English branch must put Arial 9 back.
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -260,13 +260,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P2'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -300,13 +300,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P3'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -340,13 +340,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P4'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -380,13 +380,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P5'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -420,13 +420,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P6'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -460,13 +460,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P7'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -500,13 +500,13 @@ Public Class LifeLine1
             executereader("Select * From PalmMaster Where ImageName = 'P8'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

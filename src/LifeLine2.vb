@@ -174,12 +174,12 @@ Public Class LifeLine2
                 ' uses the Heading and Desc columns in Arial 9, and the heading gets " :-"
                 ' appended. Hindi uses HeadingH and DescH in FS Hindi 11 with no suffix.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' The Hindi columns are shown in the FS Hindi face, so that font is needed for
                     ' the text to display as intended.
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -197,10 +197,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P10'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -218,10 +218,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P11'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -239,10 +239,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P12'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -260,10 +260,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P13'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -281,10 +281,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P14'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -302,10 +302,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P15'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -323,10 +323,10 @@ Public Class LifeLine2
             executereader("Select * From PalmMaster Where ImageName = 'P16'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If

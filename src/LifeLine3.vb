@@ -247,8 +247,8 @@ Public Class LifeLine3
                 ' The language is read from the main window at click time. Changing it only takes
                 ' effect on the next picture click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     ' Only the English heading gets the " :-" suffix. A null Heading or Desc would
                     ' make these lines throw, and the Catch shows the message.
@@ -257,8 +257,8 @@ Public Class LifeLine3
                 Else
                     ' The Hindi columns are shown in the FS Hindi font at size 11, not Arial 9, so
                     ' both controls get their font changed along with the text.
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -296,14 +296,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -339,14 +339,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -382,14 +382,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -425,14 +425,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -468,14 +468,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -511,14 +511,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))
@@ -554,14 +554,14 @@ Public Class LifeLine3
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9)
-                    RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
 
                     lblHdng.Text = (MyReader("Heading") & " :-")
                     RichTextBox1.Text = (MyReader("Desc"))
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11)
-                    RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
 
                     lblHdng.Text = (MyReader("HeadingH"))
                     RichTextBox1.Text = (MyReader("DescH"))

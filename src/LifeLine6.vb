@@ -219,16 +219,16 @@ Public Class LifeLine6
                 ' Language is read from the main window on every click. Switching language affects
                 ' the next click, not the text already shown.
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' The " :-" suffix is added only to the English heading.
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
                     ' Hindi columns use an 11-point Hindi font, larger than the 9-point Arial used
                     ' for English.
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -263,13 +263,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P42'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -302,13 +302,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P43'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -341,13 +341,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P44'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -380,13 +380,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P45'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -419,13 +419,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P46'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -458,13 +458,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P47'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -497,13 +497,13 @@ Public Class LifeLine6
             executereader("Select * From PalmMaster Where ImageName = 'P48'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -233,15 +233,15 @@ Public Class LifeLine7
                     ' Both fonts are set each time because the previous click may have used the
                     ' other language. If "FS Hindi" is not installed, GDI+ substitutes a default
                     ' family, and the Hindi text may not render readably.
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -280,13 +280,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P50'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -323,13 +323,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P51'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -367,13 +367,13 @@ Public Class LifeLine7
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -410,13 +410,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P53'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -453,13 +453,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P54'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -496,13 +496,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P55'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -539,13 +539,13 @@ Public Class LifeLine7
             executereader("Select * From PalmMaster Where ImageName = 'P56'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

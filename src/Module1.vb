@@ -12,6 +12,9 @@ Module Module1
     Public MyReader As SqlDataReader
     Public MyAdapter As SqlDataAdapter
     Public ds As DataSet
+    ' The reading screens' text fonts, shared so that a click does not make new ones.
+    Public ReadOnly fntEnglish As New Font("Arial", 9)
+    Public ReadOnly fntHindi As New Font("FS Hindi", 11)
 
     Sub connect()
         Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)

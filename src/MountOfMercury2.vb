@@ -133,14 +133,14 @@ Public Class MountOfMercury2
                 ' The language is read from the main form on every click. Switching it changes
                 ' only the text shown on the next click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -165,13 +165,13 @@ Public Class MountOfMercury2
             executereader("Select * From PalmMaster Where ImageName = 'B10'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -197,13 +197,13 @@ Public Class MountOfMercury2
             executereader("Select * From PalmMaster Where ImageName = 'B11'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -228,13 +228,13 @@ Public Class MountOfMercury2
             executereader("Select * From PalmMaster Where ImageName = 'B12'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

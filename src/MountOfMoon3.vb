@@ -134,8 +134,8 @@ Public Class MountOfMoon3
                 ' The language comes from the radio button on the PalmMaster form at click time.
                 ' Changing it later does not refresh text already shown.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading from
                     ' HeadingH is shown as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -143,8 +143,8 @@ Public Class MountOfMoon3
                 Else
                     ' The Hindi columns are shown in the "FS Hindi" font at 11 points, while
                     ' English uses Arial at 9 points.
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
 
@@ -172,13 +172,13 @@ Public Class MountOfMoon3
             executereader("Select * From PalmMaster Where ImageName = 'G18'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -205,13 +205,13 @@ Public Class MountOfMoon3
             executereader("Select * From PalmMaster Where ImageName = 'G19'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -238,13 +238,13 @@ Public Class MountOfMoon3
             executereader("Select * From PalmMaster Where ImageName = 'G20'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9.0!)
-                    RichTextBox1.Font = New Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

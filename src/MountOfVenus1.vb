@@ -199,16 +199,16 @@ Public Class MountOfVenus1
                     ' Fonts are set on every click because both branches reuse the same two
                     ' controls. Without this reset, English text would stay in the Hindi font
                     ' after a Hindi click.
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' English headings get " :-" appended; Hindi headings are shown as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
                     ' Hindi text is shown in the FS Hindi font at 11 points, two points larger
                     ' than the English text.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -239,13 +239,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -274,13 +274,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -309,13 +309,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -344,13 +344,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -379,13 +379,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -414,13 +414,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -449,13 +449,13 @@ Public Class MountOfVenus1
 
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

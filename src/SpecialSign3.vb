@@ -202,8 +202,8 @@ Public Class SpecialSign3
                 ' Language comes from the main form's radio button at click time. Switching
                 ' language only changes the text on the next click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader("Heading") & " :-"
@@ -211,8 +211,8 @@ Public Class SpecialSign3
                 Else
                     ' Hindi text comes from HeadingH and DescH and is drawn in the "FS Hindi" font
                     ' at 11 points, against 9 for English.
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -245,13 +245,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L18'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -283,13 +283,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L19'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -321,13 +321,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L20'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -359,13 +359,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L21'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -397,13 +397,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L22'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -435,13 +435,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L23'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -473,13 +473,13 @@ Public Class SpecialSign3
             executereader("Select * From PalmMaster Where ImageName = 'L24'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("Arial", CSng(9.0), FontStyle.Regular)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
-                    RichTextBox1.Font = New Font("FS Hindi", CSng(11.0), FontStyle.Regular)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -223,8 +223,8 @@ Public Class TF10
                 ' The language comes from the rbEnglish option on the main PalmMaster window at
                 ' click time. Switching it later does not redraw text that is already shown.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' English uses the Heading and Desc columns at Arial 9, and the heading gets "
                     ' :-" after it.
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
@@ -232,8 +232,8 @@ Public Class TF10
                 Else
                     ' Hindi uses the HeadingH and DescH columns in the FS Hindi font at size 11,
                     ' with no suffix on the heading.
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -265,13 +265,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N74'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -303,13 +303,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N75'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -341,13 +341,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N76'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -379,13 +379,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N77'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -417,13 +417,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N78'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -455,13 +455,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N79'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -493,13 +493,13 @@ Public Class TF10
             executereader("Select * From PalmMaster Where ImageName = 'N80'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -236,8 +236,8 @@ Public Class TF12
                 ' moment of the click. Text already on screen is not redrawn when that option
                 ' changes later.
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored.
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
@@ -246,8 +246,8 @@ Public Class TF12
                     ' The Hindi columns are drawn in the "FS Hindi" font at 11 points, compared
                     ' with Arial at 9 for English, so this text depends on that font being
                     ' installed.
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -281,13 +281,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N90'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -321,13 +321,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N91'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -361,13 +361,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N92'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -401,13 +401,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N93'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -441,13 +441,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N94'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -481,13 +481,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N95'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -521,13 +521,13 @@ Public Class TF12
             executereader("Select * From PalmMaster Where ImageName = 'N96'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If

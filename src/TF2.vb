@@ -213,8 +213,8 @@ Public Class TF2
                 ' The language is read from PalmMaster each time a picture is clicked. Changing it
                 ' later only affects the next click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets " :-" added. The Hindi heading is shown as it
                     ' is stored.
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
@@ -222,8 +222,8 @@ Public Class TF2
                 Else
                     ' The Hindi fields are shown in FS Hindi at 11 points, and that font must be
                     ' installed for them to display properly.
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
 
@@ -257,13 +257,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N10'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -295,13 +295,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N11'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -334,13 +334,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N12'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -373,13 +373,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N13'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -413,13 +413,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N14'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -452,13 +452,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N15'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -491,13 +491,13 @@ Public Class TF2
             executereader("Select * From PalmMaster Where ImageName = 'N16'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If

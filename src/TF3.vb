@@ -5,9 +5,6 @@
 ''' </summary>
 Public Class TF3
 
-    Private ReadOnly fntEnglish As New Font("Arial", 9)
-    Private ReadOnly fntHindi As New Font("FS Hindi", 11)
-
     ''' <summary>
     ''' Opens TF2 inside the PalmMaster MDI parent and closes this form. Selections stay stored as
     ''' they are, because only BtnClose resets them.

@@ -234,8 +234,8 @@ Public Class TF7
                 ' The language is read on each click, so changing it on PalmMaster only affects
                 ' the next click, not the text already shown.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading goes in as
                     ' stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
@@ -243,8 +243,8 @@ Public Class TF7
                 Else
                     ' Hindi text uses the FS Hindi font at 11 points rather than Arial at 9, so
                     ' both controls are given fonts again on every click.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -282,13 +282,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -324,13 +324,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -366,13 +366,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -407,13 +407,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -448,13 +448,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -489,13 +489,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -530,13 +530,13 @@ Public Class TF7
             If MyReader.Read = True Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

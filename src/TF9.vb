@@ -235,13 +235,13 @@ Public Class TF9
                 ' The language is read from the main form at click time. Switching language does
                 ' not redraw text already shown until the next picture click.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. The Hindi heading is shown
                     ' as stored, in an 11 point font instead of 9.
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -273,11 +273,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N66'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -309,11 +309,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N67'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -345,11 +345,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N68'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -382,11 +382,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N69'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -418,11 +418,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N70'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -454,11 +454,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N71'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -490,11 +490,11 @@ Public Class TF9
             executereader("Select * From PalmMaster Where ImageName = 'N72'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader("Heading") & " :-"
                     RichTextBox1.Text = MyReader("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader("HeadingH")
                     RichTextBox1.Text = MyReader("DescH")
                 End If

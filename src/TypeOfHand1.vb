@@ -195,16 +195,16 @@ Public Class TypeOfHand1
                 If PalmMaster.rbEnglish.Checked = True Then
                     ' Fonts are set on every click because an earlier click may have left the
                     ' other language's font in place.
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
                     ' Hindi uses the HeadingH and DescH columns in FS Hindi at 11 points; English
                     ' uses Arial at 9.
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -236,13 +236,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y2'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -274,13 +274,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y3'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -312,13 +312,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y4'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -350,13 +350,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y5'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -388,13 +388,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y6'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -426,13 +426,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y7'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -464,13 +464,13 @@ Public Class TypeOfHand1
             executereader("Select * From PalmMaster Where ImageName = 'Y8'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -211,14 +211,14 @@ Public Class Yog17
                 If PalmMaster.rbEnglish.Checked = True Then
                     ' The font is set before the text because the Hindi columns are shown in FS
                     ' Hindi at size 11 and the English ones in Arial at size 9.
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix. HeadingH is shown as stored.
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -252,13 +252,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C130'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -290,13 +290,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C131'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -330,13 +330,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C132'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -370,13 +370,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C133'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -411,13 +411,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C134'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -451,13 +451,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C135'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -491,13 +491,13 @@ Public Class Yog17
             Call executereader("Select * From PalmMaster Where ImageName = 'C136'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
                 End If

@@ -144,7 +144,7 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C169'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix; the Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
@@ -152,7 +152,7 @@ Public Class Yog22
                     ' Any state other than rbEnglish checked selects Hindi. The Hindi text needs
                     ' the FS Hindi font at the larger size 11, and both controls must be switched
                     ' together.
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -171,10 +171,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C170'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -193,10 +193,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C171'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -215,10 +215,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C172'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -237,10 +237,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C173'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -259,10 +259,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C174'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -281,10 +281,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C175'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If
@@ -303,10 +303,10 @@ Public Class Yog22
             executereader("Select * From PalmMaster Where ImageName = 'C176'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    lblHdng.Font = New Font("Arial", 9) : RichTextBox1.Font = New Font("Arial", 9)
+                    lblHdng.Font = fntEnglish : RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-" : RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New Font("FS Hindi", 11) : RichTextBox1.Font = New Font("FS Hindi", 11)
+                    lblHdng.Font = fntHindi : RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH") : RichTextBox1.Text = MyReader.Item("DescH")
                 End If
             End If

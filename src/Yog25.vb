@@ -223,8 +223,8 @@ Public Class Yog25
                 ' The language is read from PalmMaster each time a picture is clicked. A language
                 ' change therefore shows on the next click, not on text already displayed.
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the trailing " :-". The Hindi heading is shown
                     ' as stored.
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
@@ -234,8 +234,8 @@ Public Class Yog25
                     ' Hindi" at 11 points instead of Arial at 9. The font and the columns must
                     ' switch together. If the font is not available on the machine, the form falls
                     ' back to a substitute font.
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -268,13 +268,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C194'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -307,13 +307,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C195'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -347,13 +347,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C196'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -386,13 +386,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C197'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -424,13 +424,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C198'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -463,13 +463,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C199'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If
@@ -502,13 +502,13 @@ Public Class Yog25
             executereader("Select * From PalmMaster Where ImageName = 'C200'")
             If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked Then
-                    lblHdng.Font = New System.Drawing.Font("Arial", 9.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("Arial", 9.0!)
+                    lblHdng.Font = fntEnglish
+                    RichTextBox1.Font = fntEnglish
                     lblHdng.Text = MyReader.Item("Heading") & " :-"
                     RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    lblHdng.Font = New System.Drawing.Font("FS Hindi", 11.0!)
-                    RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11.0!)
+                    lblHdng.Font = fntHindi
+                    RichTextBox1.Font = fntHindi
                     lblHdng.Text = MyReader.Item("HeadingH")
                     RichTextBox1.Text = MyReader.Item("DescH")
                 End If

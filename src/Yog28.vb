@@ -201,16 +201,16 @@ Public Class Yog28
         ' The language is read from the main form at click time. Switching it does not redraw text
         ' already shown until a picture is clicked again.
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           ' Only the English heading gets the " :-" suffix. The Hindi heading is shown as stored.
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
           ' The Hindi columns are shown in FS Hindi at 11 points. The English branch sets Arial
           ' back because both controls keep whichever font was set last.
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -243,13 +243,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C218'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -282,13 +282,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C219'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -321,13 +321,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C220'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -361,13 +361,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C221'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -401,13 +401,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C222'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -441,13 +441,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C223'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If
@@ -481,13 +481,13 @@ Public Class Yog28
       executereader("Select * From PalmMaster Where ImageName = 'C224'")
       If MyReader.Read Then
         If (PalmMaster.rbEnglish.Checked = True) Then
-          lblHdng.Font = New Font("Arial", 9.0!)
-          RichTextBox1.Font = New Font("Arial", 9.0!)
+          lblHdng.Font = fntEnglish
+          RichTextBox1.Font = fntEnglish
           lblHdng.Text = MyReader("Heading") & " :-"
           RichTextBox1.Text = MyReader("Desc")
         Else
-          lblHdng.Font = New Font("FS Hindi", 11.0!)
-          RichTextBox1.Font = New Font("FS Hindi", 11.0!)
+          lblHdng.Font = fntHindi
+          RichTextBox1.Font = fntHindi
           lblHdng.Text = MyReader("HeadingH")
           RichTextBox1.Text = MyReader("DescH")
         End If

@@ -250,16 +250,16 @@ Public Class Yog29
                 ' The language is read from the main form at click time. Changing it later does
                 ' not redraw the text until an image is clicked again.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' Only the English heading gets the " :-" suffix.
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
                     ' The Hindi columns HeadingH and DescH are shown with the FS Hindi font at 11
                     ' points instead of Arial at 9.
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -303,13 +303,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -354,13 +354,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -403,13 +403,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -452,13 +452,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -500,13 +500,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -548,13 +548,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If
@@ -596,13 +596,13 @@ Public Class Yog29
             If MyReader.Read Then
 
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New Font("Arial", 9)
-                    Me.RichTextBox1.Font = New Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = MyReader("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader("Desc")
                 Else
-                    Me.lblHdng.Font = New Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = MyReader("HeadingH")
                     Me.RichTextBox1.Text = MyReader("DescH")
                 End If

@@ -223,8 +223,8 @@ Public Class Yog5
                 ' takes effect with the next picture clicked. Fonts are set each time because the
                 ' two languages use different fonts and sizes.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     ' English headings get " :-" added to the end. Hindi headings are shown as
                     ' stored.
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
@@ -233,8 +233,8 @@ Public Class Yog5
                     ' Hindi text comes from the HeadingH and DescH columns and is drawn in the FS
                     ' Hindi font at 11 points. It relies on that font being installed on the
                     ' machine.
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -267,13 +267,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C34'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -302,13 +302,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C35'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -337,13 +337,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C36'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -372,13 +372,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C37'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -407,13 +407,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C38'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -442,13 +442,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C39'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If
@@ -477,13 +477,13 @@ Public Class Yog5
             executereader("Select * From PalmMaster Where ImageName = 'C40'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
                     Me.lblHdng.Text = (MyReader.Item("Heading") & " :-")
                     Me.RichTextBox1.Text = (MyReader.Item("Desc"))
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
                     Me.lblHdng.Text = (MyReader.Item("HeadingH"))
                     Me.RichTextBox1.Text = (MyReader.Item("DescH"))
                 End If

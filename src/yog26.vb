@@ -225,14 +225,14 @@ Public Class yog26
                 ' :-" after the heading. Hindi uses HeadingH and DescH in a larger font and shows
                 ' the heading as stored.
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -271,14 +271,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C202'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -317,14 +317,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C203'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -363,14 +363,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C204'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -409,14 +409,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C205'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -456,14 +456,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C206'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -503,14 +503,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C207'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
@@ -549,14 +549,14 @@ Public Class yog26
             executereader("Select * From PalmMaster Where ImageName = 'C208'")
             If MyReader.Read = True Then
                 If PalmMaster.rbEnglish.Checked = True Then
-                    Me.lblHdng.Font = New System.Drawing.Font("Arial", 9)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("Arial", 9)
+                    Me.lblHdng.Font = fntEnglish
+                    Me.RichTextBox1.Font = fntEnglish
 
                     Me.lblHdng.Text = MyReader.Item("Heading") & " :-"
                     Me.RichTextBox1.Text = MyReader.Item("Desc")
                 Else
-                    Me.lblHdng.Font = New System.Drawing.Font("FS Hindi", 11)
-                    Me.RichTextBox1.Font = New System.Drawing.Font("FS Hindi", 11)
+                    Me.lblHdng.Font = fntHindi
+                    Me.RichTextBox1.Font = fntHindi
 
                     Me.lblHdng.Text = MyReader.Item("HeadingH")
                     Me.RichTextBox1.Text = MyReader.Item("DescH")
