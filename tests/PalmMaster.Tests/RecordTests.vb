@@ -28,10 +28,12 @@ Public Class RecordTests
         Dim main = Harness.Start()
         Module1.executenonquery("update PalmMaster set Stts=1 where ID in (5,932)")
         main.LifeLineToolStripMenuItem.PerformClick()
+        main.nme = "Ravi"
         Harness.Answer("No")
         main.NewToolStripMenuItem1.PerformClick()
         Harness.Pump()
         Assert.That(Count("select count(*) from PalmMaster where Stts=1"), [Is].EqualTo(2))
+        Assert.That(main.nme, [Is].EqualTo("Ravi"))
         Assert.That(main.MdiChildren.Length, [Is].EqualTo(1))
 
         Harness.Answer("Yes")
@@ -163,6 +165,9 @@ Public Class RecordTests
         Dim form = F.ChangeHeader
         Assert.That(form.tbName.Text, [Is].EqualTo("Company Name"))
         Assert.That(form.tbAdd1.Text, [Is].EqualTo("Address Line 1"))
+        Dim apostrophe As New KeyPressEventArgs("'"c)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.tbName, {apostrophe})
+        Assert.That(apostrophe.Handled, [Is].True, "a typed apostrophe is dropped, not turned into a backspace")
         form.tbName.Text = ""
         Harness.Answer("OK")
         form.Button1.PerformClick()
