@@ -17,7 +17,7 @@ Public Class DltCstmrDtl
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub CstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DltCstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size

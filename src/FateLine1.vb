@@ -45,7 +45,7 @@ Public Class FateLine1
     ''' a hidden box always means the picture is not chosen. Only the first row matched is looked
     ''' at, so duplicate rows for one image make no difference.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FateLine1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='F1'")
             ' Read returns True when at least one row matches. The ID itself is not used, only

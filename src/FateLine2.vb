@@ -45,7 +45,7 @@ Public Class FateLine2
     ''' This runs when the form loads. It rebuilds the ticks from the database so that selections
     ''' made earlier survive leaving and returning to this screen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FateLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each tick box is shown only when its row has Stts set to Yes. Its visibility and its
             ' checked state are kept equal, and the click handlers rely on that.

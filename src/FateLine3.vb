@@ -39,7 +39,7 @@ Public Class FateLine3
     ''' click handlers write by ChkBoxName. A row must carry both names, such as F17 and CF17, for a
     ''' choice made on this screen to show on the next load.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FateLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' MyReader is read straight after each query, so each row test must stay directly
             ' after its own executereader call.

@@ -41,7 +41,7 @@ Public Class FateLine4
     ''' Rebuilds the tick boxes from the database, so choices survive leaving and reopening this
     ''' screen. Only whether a row comes back matters, not its ID.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FateLine4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='F25'")
             If MyReader.Read Then

@@ -31,11 +31,11 @@ Public Class FateLine5
     End Sub
 
     ''' <summary>
-    ''' Handles this form's Load event whatever its name. Each tick box is shown ticked only when
+    ''' Handles this form's Load event. Each tick box is shown ticked only when
     ''' its picture's row has Stts = Yes, so choices saved earlier reappear when the page is
     ''' reopened.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FateLine5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The row is looked up by ImageName here, but the click handlers write by ChkBoxName.
             ' A saved choice only comes back if the row with ImageName F33 is also the row with

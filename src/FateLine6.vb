@@ -39,7 +39,7 @@ Public Class FateLine6
     ''' <summary>
     ''' Runs on this form's Load and restores each checkbox from the saved Stts values.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FateLine6_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A checkbox is both shown and ticked only when a row for that image has Stts Yes.
             ' This is how choices saved earlier come back when the page is opened again. With no

@@ -29,7 +29,7 @@ Public Class HeadLine1
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If any query throws, the remaining boxes keep their designer state of hidden and
         ' unticked, and the size lock below is skipped.
         Try

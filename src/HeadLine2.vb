@@ -38,7 +38,7 @@ Public Class HeadLine2
     ''' Runs on form load. It rebuilds the checkboxes from the database, so selections saved on an
     ''' earlier visit show again.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             'Making check box visible/invisible

@@ -41,7 +41,7 @@ Public Class HeadLine3
     ''' pair ImageName 'Hn' with ChkBoxName 'CHn', or a tick set by a click will not reappear when
     ''' the page is opened again.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H17'")
             ' This Read tests the result of the query directly above it. Keep each query and its

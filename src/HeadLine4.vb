@@ -45,7 +45,7 @@ Public Class HeadLine4
     ''' close button reset Stts, so the form's own state cannot be relied on. A tick is shown only
     ''' while it is checked, and it is checked only when its row has Stts = Yes.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Read returns True when at least one selected row matches. Either branch sets both
             ' Checked and Visible, so the two never disagree.

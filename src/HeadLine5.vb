@@ -48,7 +48,7 @@ Public Class HeadLine5
     ''' Handles this form's Load and restores each checkbox from the database. A row with Stts = Yes
     ''' makes that picture's box ticked and visible; no row leaves the box hidden and unticked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Each If below relies on MyReader holding the result of the executereader call just

@@ -40,7 +40,7 @@ Public Class HeadLine6
     ''' Runs on this form's Load. For each of H41 to H47, it shows and checks the marker only when a
     ''' selected row exists, and otherwise hides and unchecks it.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeadLine6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The row with ImageName 'H41' must also have ChkBoxName 'CH41'. Load reads by
             ' ImageName but the click handlers write by ChkBoxName, so a mismatch would save a

@@ -38,7 +38,7 @@ Public Class Head_Life1
     ''' Rebuilds the ticks from the database each time the form loads, so choices saved earlier
     ''' reappear.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Head_Life1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Load looks rows up by ImageName, while the picture and checkbox handlers update by

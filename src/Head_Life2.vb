@@ -40,7 +40,7 @@ Public Class Head_Life2
     ''' Rebuilds every tick from the database, so choices made earlier survive reopening the page.
     ''' Each picture is looked up by ImageName, and any returned row counts as chosen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Head_Life2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If a query throws, the remaining ticks keep the designer default of hidden and
         ' unchecked.
         Try

@@ -34,7 +34,7 @@ Public Class Head_s_Life1
     ''' Sets each box from the stored Stts flag of its picture. The designer hides all eight, so a
     ''' box stays hidden unless its row says Yes.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Head_s_Life1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A box shows only if a row for its picture has Stts = Yes. On this page Visible and
             ' Checked always change together, so a visible box means a stored selection.

@@ -39,7 +39,7 @@ Public Class Head_s_Life2
     ''' what was picked before. This lookup goes by ImageName, while the click handlers save by
     ''' ChkBoxName. A choice only comes back if one row carries both HsLn and CHsLn with the same n.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Head_s_Life2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='HsL9'")
             ' A matching row means chosen. No row leaves the checkbox hidden and unchecked, the

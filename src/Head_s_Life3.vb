@@ -32,7 +32,7 @@ Public Class Head_s_Life3
     ''' picture has Stts = Yes. Load looks rows up by ImageName, but the click handlers write by
     ''' ChkBoxName. A row must carry both 'HsL17' and 'CHsL17' for a saved choice to come back.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Head_s_Life3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='HsL17'")
             ' Read is True when at least one row matches, so duplicate rows count the same as one.

@@ -32,10 +32,10 @@ Public Class HeartLine1
     End Sub
 
     ''' <summary>
-    ''' Handles this form's own Load despite its name. It restores each picture's checkbox from the
+    ''' Handles this form's own Load. It restores each picture's checkbox from the
     ''' Stts flag of the row with the matching ImageName.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' MyReader is read straight after each executereader call. Each block pairs one query

@@ -38,10 +38,10 @@ Public Class HeartLine2
     End Sub
 
     ''' <summary>
-    ''' Runs on this form's Load despite its name. It rebuilds each tick from the database so the
+    ''' Runs on this form's Load. It rebuilds each tick from the database so the
     ''' page shows selections saved earlier, including those made before moving to another page.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The selection is read here by ImageName but written by the click handlers by
             ' ChkBoxName. A row with ImageName 'HR9' must therefore carry ChkBoxName 'CHR9', or a

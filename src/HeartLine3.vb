@@ -39,7 +39,7 @@ Public Class HeartLine3
     ''' Rebuilds every tick box from the database, because the page is closed, not hidden, whenever
     ''' the user moves away.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rows are looked up by ImageName here but written by ChkBoxName in the click
             ' handlers. Each row must carry both names for the same picture (HR17 with CHR17), or

@@ -34,7 +34,7 @@ Public Class HeartLine4
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The ticks are rebuilt from the database every time the form loads, so a new instance
             ' shows the same selections. This lookup matches on ImageName while every write

@@ -38,7 +38,7 @@ Public Class HeartLine5
     ''' Rebuilds the ticks from PalmMaster each time the form loads. The screen keeps no choices of
     ''' its own between visits.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A chosen picture is any row with this ImageName and Stts set. If such a row exists,
             ' the tick is shown and checked.

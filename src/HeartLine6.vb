@@ -43,7 +43,7 @@ Public Class HeartLine6
     ''' and shown if at least one row with that ImageName has Stts = Yes, and is hidden and cleared
     ''' otherwise.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' The lookup here is by ImageName, while the click handlers set the flag by

@@ -35,9 +35,9 @@ Public Class HeartLine7
     End Sub
 
     ''' <summary>
-    ''' Runs on this form's Load. Only the Handles clause binds it, so its name has no effect.
+    ''' Runs on this form's Load.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HeartLine7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rebuilds each checkbox from the table. Here the lookup is by ImageName, but the
             ' click handlers write by ChkBoxName. One row must carry both ImageName 'HRnn' and

@@ -37,7 +37,7 @@ Public Class IntuitionLine1
     ''' Runs when the form loads and rebuilds all eight checkboxes from the table, so selections
     ''' made earlier survive closing and reopening this screen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub IntuitionLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A checkbox is shown only while its picture's row has Stts = Yes, so visibility
             ' doubles as the selected marker. The designer starts all eight hidden.

@@ -24,7 +24,7 @@ Public Class IntuitionLine2
     ''' Ticks are rebuilt from the database on every load, so choices made earlier reappear when the
     ''' page is reopened.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub IntuitionLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='I9'")
             If MyReader.Read = True Then

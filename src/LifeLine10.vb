@@ -39,10 +39,10 @@ Public Class LifeLine10
     End Sub
 
     ''' <summary>
-    ''' Runs on MyBase.Load despite its name. Rebuilds the ticks from the table so that a tick is
+    ''' Runs on MyBase.Load. Rebuilds the ticks from the table so that a tick is
     ''' visible exactly when it is checked, which the tick click handlers rely on.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine10_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Only whether a row exists matters. With several matching rows the first is enough,
             ' and with none the tick is hidden and cleared.

@@ -30,7 +30,7 @@ Public Class LifeLine11
     ''' here by ImageName, but clicks save by ChkBoxName, so for each pair both names must sit on
     ''' the same row.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine11_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='P81'")
             If MyReader.Read Then

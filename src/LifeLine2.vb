@@ -10,7 +10,7 @@ Public Class LifeLine2
     ''' click handlers update them by ChkBoxName. The row for P9 must therefore carry ChkBoxName C9,
     ''' and likewise for each pair, or a tick will not come back on reopening.
     ''' </summary>
-    Private Sub LifeLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If any query throws, the remaining ticks keep their designer state (hidden and
         ' unchecked) and the size lock below is skipped. The only report is the message box.
         Try

@@ -20,7 +20,7 @@ Public Class LifeLine5
 
         End Try
     End Sub
-    Private Sub LifeLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

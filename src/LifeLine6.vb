@@ -42,7 +42,7 @@ Public Class LifeLine6
     ''' Runs on this form's Load. Rebuilds every tick box from the table, because each time the page
     ''' opens, the boxes start from the designer state (hidden and unchecked).
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Selection is looked up by ImageName here but written by ChkBoxName in the click
             ' handlers. The row with ImageName 'P41' must therefore also carry ChkBoxName 'C41',

@@ -39,7 +39,7 @@ Public Class LifeLine7
     ''' Restores each tick from the database when the page opens. A box whose query returns no row
     ''' is hidden and left unchecked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' The tick shown here comes from the row matched by ImageName, while the click

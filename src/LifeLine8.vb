@@ -37,7 +37,7 @@ Public Class LifeLine8
     ''' Rebuilds the tick boxes from the database each time the page opens, so choices made earlier
     ''' survive moving between pages.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Reads go by ImageName here, while the click handlers write by ChkBoxName. Each row
             ' needs matching names (ImageName 'P57' with ChkBoxName 'C57') or a stored choice will

@@ -41,7 +41,7 @@ Public Class LifeLine9
     ''' Rebuilds the ticks from the database each time the page loads, so returning from another
     ''' page shows the earlier selections again.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LifeLine9_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Set to True when the query finds at least one selected row for that image name.
             Dim c As Boolean

@@ -37,7 +37,7 @@ Public Class MarriageLine1
     ''' throws, the remaining ticks keep their designer default (hidden), and the size lock below is
     ''' skipped.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MarriageLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each If below relies on MyReader holding the result of the executereader call just
             ' before it, so a query and its check must stay together and in this order.

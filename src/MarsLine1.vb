@@ -39,7 +39,7 @@ Public Class MarsLine1
     ''' Restores the marks saved in PalmMaster each time the form loads, using one query per
     ''' picture.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub MarsLine1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' Marks are read back by ImageName but written by ChkBoxName, so each row must hold
             ' the matching pair, for example ImageName 'R3' with ChkBoxName 'CR3'. Otherwise a

@@ -44,7 +44,7 @@ Public Class MercuryLine1
     ''' Handles MyBase.Load, so it runs every time this form loads. Each checkbox is shown only when
     ''' its row has Stts set to Yes; checked and visible always change together on this screen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='M1'")
             If MyReader.Read Then

@@ -40,7 +40,7 @@ Public Class MercuryLine2
     ''' message and skips the remaining checks, leaving the later boxes hidden and unticked as laid
     ''' out.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load finds rows by ImageName, but the click handlers write by ChkBoxName. Each row
             ' must therefore pair ImageName 'Mn' with ChkBoxName 'CMn', or a saved choice will not

@@ -40,7 +40,7 @@ Public Class MercuryLine3
     ''' screen. Both branches set Visible and Checked together to keep the rule that a checkbox
     ''' shows only when checked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Any matching row counts as selected. Only the first Read is checked, so duplicate
             ' rows make no difference.

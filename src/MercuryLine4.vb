@@ -39,7 +39,7 @@ Public Class MercuryLine4
     ''' Runs when this form loads. It restores each tick box from the saved rows, so selections made
     ''' earlier still show when the user returns to this page.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rows are looked up here by ImageName, while the click handlers write Stts by
             ' ChkBoxName. A restored tick only matches a click when the row named CM25 is the same

@@ -37,11 +37,11 @@ Public Class MercuryLine5
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handler runs on this form's Load event through the Handles clause. A
+    ''' This handler runs on this form's Load event. A
     ''' checkbox is shown only for an image whose row has Stts set, so a hidden checkbox always
     ''' means unselected.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The lookup is by ImageName, but the click handlers write by ChkBoxName. The row with
             ' ImageName 'M33' must also carry ChkBoxName 'CM33', or a saved selection will not

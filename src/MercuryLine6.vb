@@ -33,7 +33,7 @@ Public Class MercuryLine6
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MercuryLine6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any error skips every check after the one that failed. Those ticks then stay hidden and
         ' unchecked as the designer left them, and the size lock at the end is not applied.
         Try

@@ -30,7 +30,7 @@ Public Class MountOfJupiter1
     ''' <summary>
     ''' Handles MyBase.Load wires this to the form's load; the method name plays no part.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfJupiter1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Read only tests whether a matching row exists; the ID is not used. A row with Stts =

@@ -37,7 +37,7 @@ Public Class MountOfJupiter2
     ''' This handles MyBase.Load, so it runs when this screen loads. Each mark is visible exactly
     ''' when its row has Stts = Yes, which keeps the saved choices and the screen in step.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfJupiter2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Only the existence of a row matters here. The ID value is never read.

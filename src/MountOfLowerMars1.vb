@@ -37,7 +37,7 @@ Public Class MountOfLowerMars1
     ''' when a row for its picture has Stts = Yes; otherwise it is hidden and unchecked. A visible
     ''' checkbox therefore always means a marked picture.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfLowerMars1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
             Try
                 ' Rows are looked up here by ImageName, but the click handlers write Stts by
                 ' ChkBoxName. A mark survives a reload only if the row with ImageName 'E1' also

@@ -23,7 +23,7 @@ Public Class MountOfLowerMars2
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfLowerMars2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Restores ticks saved earlier. A box is visible only while ticked, and this rule
             ' holds across every handler.

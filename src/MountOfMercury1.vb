@@ -38,7 +38,7 @@ Public Class MountOfMercury1
     ''' Restores this screen's marks from the database, so choices saved earlier show again when the
     ''' screen reopens.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfMercury1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Load finds rows by ImageName, but the click handlers update rows by ChkBoxName. A

@@ -35,7 +35,7 @@ Public Class MountOfMercury2
     ''' Restores each check box from the stored Stts, so choices made before leaving the page
     ''' reappear. Only whether a first row exists is used.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfMercury2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rows are matched here by ImageName, but the click handlers update them by
             ' ChkBoxName. The row for B9 must therefore also carry ChkBoxName CB9, and likewise

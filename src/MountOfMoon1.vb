@@ -35,7 +35,7 @@ Public Class MountOfMoon1
     ''' Runs on every load. Each checkbox is shown, and checked, only when its image's row has Stts
     ''' = Yes, so earlier selections come back from the table.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfMoon1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Selection state is read here by ImageName 'Gn', but the click handlers write it by
             ' ChkBoxName 'CGn'. Both names must sit on the same row, or a stored selection will

@@ -35,7 +35,7 @@ Public Class MountOfMoon2
     ''' Runs on every load. Yes and No are written as bare words in this SQL and in the updates, so
     ''' the database must take them as boolean values.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfMoon2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Picks are restored by ImageName, but picture and checkbox clicks write by
             ' ChkBoxName. A row must hold both G9 and CG9 for a pick to survive reopening.

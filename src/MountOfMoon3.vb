@@ -31,7 +31,7 @@ Public Class MountOfMoon3
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfMoon3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' For each picture, a row with Stts = Yes restores a visible tick. Otherwise the tick

@@ -43,7 +43,7 @@ Public Class MountOfSaturn1
     ''' makes CKn ticked and visible, and no such row hides and unticks it. The boxes therefore show
     ''' what was saved, not what the designer set.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfSaturn1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='K1'")
             ' With no selected row for K1, the else branch both hides and unticks the box, so no

@@ -28,7 +28,7 @@ Public Class MountOfSaturn2
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfSaturn2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each box mirrors its row's Stts flag. A hidden box means not chosen, so Visible and
             ' Checked always change together here and in the click handlers.

@@ -43,7 +43,7 @@ Public Class MountOfSun1
     ''' the screen. Rows are looked up here by ImageName, while the click handlers write by
     ''' ChkBoxName, so a saved tick shows only when both names sit on the same row.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfSun1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             'CA1 = Checkbox

@@ -38,7 +38,7 @@ Public Class MountOfUpperMars1
     ''' up by ImageName here but written by ChkBoxName in the click handlers, so the row for 'Dn'
     ''' must carry ChkBoxName 'CDn' or a saved choice will not reappear.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfUpperMars1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
            
             ' MyReader is read straight after each query, so each check sees only the result of

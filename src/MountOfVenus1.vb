@@ -37,7 +37,7 @@ Public Class MountOfVenus1
     ''' ticked box; every other picture gets a hidden, unticked one. If a query throws, the
     ''' remaining boxes keep their designer state, which is hidden.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfVenus1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='O1'")
             If MyReader.Read Then

@@ -35,7 +35,7 @@ Public Class MountOfVenus2
     ''' Restores each check box from the database when the page opens. Each MyReader.Read follows
     ''' its own executereader call, so each check box reflects only the query just before it.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MountOfVenus2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='O9'")
             If MyReader.Read Then

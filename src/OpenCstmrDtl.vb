@@ -38,7 +38,7 @@ Public Class OpenCstmrDtl
         End Try
     End Sub
 
-    Private Sub CstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OpenCstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size

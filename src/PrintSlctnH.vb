@@ -13,7 +13,7 @@ Public Class PrintSlctnH
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub PrintSlctn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PrintSlctnH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select PrsnName from LastPerson where TtlId=3")
             If MyReader.Read Then

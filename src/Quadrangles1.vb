@@ -28,7 +28,7 @@ Public Class Quadrangles1
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Quadrangles1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' The checkboxes are rebuilt from the database each time the page loads, so choices

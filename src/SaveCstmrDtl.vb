@@ -67,7 +67,7 @@ Public Class SaveCstmrDtl
     End Sub
 
 
-    Private Sub CstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SaveCstmrDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size

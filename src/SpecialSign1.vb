@@ -25,7 +25,7 @@ Public Class SpecialSign1
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each box is restored from the saved Stts flag, so signs chosen earlier are still
             ' ticked when the page is opened again after leaving through Next.

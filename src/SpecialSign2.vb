@@ -37,7 +37,7 @@ Partial Public Class SpecialSign2
     ''' while the clicks update by ChkBoxName, so each row must carry both 'Ln' and the matching
     ''' 'CLn'.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' If a lookup throws, the outer handler shows the message and the checkboxes not yet
             ' reached keep their designer state, hidden and unticked.

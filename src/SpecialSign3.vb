@@ -38,7 +38,7 @@ Public Class SpecialSign3
     ''' Rebuilds the checkboxes from the database on every load. Stts is the only record of a
     ''' selection, and a checkbox is shown only while its row has Stts = Yes.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='L17'")
             ' Read returns True if at least one row matches, so duplicate rows for the same image

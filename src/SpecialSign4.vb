@@ -34,7 +34,7 @@ Public Class SpecialSign4
     ''' Restores the tick boxes from the stored Stts values, so going back to this page shows the
     ''' signs picked earlier. The designer starts every tick box hidden.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A row read back means sign L25 is selected. Its tick box is then shown ticked;
             ' otherwise it stays hidden and unticked. The seven blocks below do the same for L26

@@ -41,7 +41,7 @@ Public Class SpecialSign5
     ''' Rebuilds the check boxes from the database, so signs picked on an earlier visit show as
     ''' ticked again.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A sign counts as selected when a row with Stts = Yes exists. A match ticks and shows
             ' the box; no match hides and clears it. Visible and Checked are always set together,

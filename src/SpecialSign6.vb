@@ -25,7 +25,7 @@ Public Class SpecialSign6
     ''' <summary>
     ''' Brings each checkbox in line with the stored Stts value before the form is shown.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SpecialSign6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A sign counts as selected when this query returns at least one row. Each checkbox is
             ' shown only while its sign is selected, so Visible and Checked are always set

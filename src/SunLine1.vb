@@ -38,7 +38,7 @@ Public Class SunLine1
     ''' Restores the ticks from the saved Stts of each shape. A checked box is also made visible and
     ''' an unchecked one hidden, the same pairing the click handlers keep.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SunLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each check reads MyReader straight after executereader, so it relies on MyReader
             ' holding the result of the query just issued. A shape is ticked if a row for it has

@@ -41,10 +41,10 @@ Public Class SunLine2
     End Sub
 
     ''' <summary>
-    ''' Load handler for this page despite its name. The checkbox marks and their Stts values stay
+    ''' Load handler for this page. The checkbox marks and their Stts values stay
     ''' in step only if every write to Stts goes through this form's handlers.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SunLine2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each of the eight blocks rebuilds one checkbox from the database. Stts = Yes for
             ' that image makes the box checked and visible, and no matching row makes it hidden

@@ -33,7 +33,7 @@ Public Class SunLine3
     ''' This restores each checkbox from the database every time the page loads, whether the page
     ''' was reached by Previous or by Next.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SunLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The selection lives in the stored Stts flag, not in the form. Reopening the page
             ' after Previous or Next rebuilds the ticks from here. A checkbox is visible exactly

@@ -42,7 +42,7 @@ Public Class SunLine4
     ''' Sets each tick from the stored Stts so the page matches the database on every load. Picture
     ''' n and box CSn are handled in the same way for all eight pairs.
     ''' </summary>
-    Private Sub LifeLine3_Load( _
+    Private Sub SunLine4_Load( _
      ByVal sender As System.Object, _
      ByVal e As System.EventArgs) Handles MyBase.Load
         Try

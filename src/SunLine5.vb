@@ -38,7 +38,7 @@ Public Class SunLine5
     ''' Close all close this form, so each visit builds a fresh form and re-runs this against
     ''' whatever the other pages have saved.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SunLine5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each picture's stored state is read by ImageName here, but the click handlers write
             ' it by ChkBoxName. A row must carry both matching names ('S33' with 'CS33', and so

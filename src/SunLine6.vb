@@ -36,7 +36,7 @@ Public Class SunLine6
     ''' The Handles clause wires this to this form's Load event, so it runs whenever a SunLine6
     ''' instance first shows.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SunLine6_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each of the eight blocks below restores one tick from the stored state. A row with
             ' Stts = Yes makes its box visible and checked. No such row leaves the box hidden and

@@ -37,7 +37,7 @@ Public Class TF1
     ''' Rebuilds the checkboxes from the table on every load, so choices survive leaving through
     ''' Next and coming back.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' All eight checks share one Try. If a query throws, the later checkboxes stay in their
         ' designer state (hidden and unchecked), and the size lock below is skipped.
         Try

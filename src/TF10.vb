@@ -39,7 +39,7 @@ Public Class TF10
     ''' Rebuilds the ticks from the database. A box is shown and checked only when a row with that
     ''' ImageName has Stts = Yes; otherwise it is hidden and unchecked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' MyReader is read right after each executereader call, so the code relies on it
             ' holding that call's result until the next call.

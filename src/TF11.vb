@@ -48,7 +48,7 @@ Public Class TF11
     ''' Rebuilds the ticks from the database each time the page loads, so choices made before
     ''' leaving with Previous or Next come back.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

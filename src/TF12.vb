@@ -45,7 +45,7 @@ Public Class TF12
     ''' write by ChkBoxName. So each row must carry both names of the pair, for example ImageName
     ''' 'N89' with ChkBoxName 'CN89', or a selection made on click will not show on reload.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Only whether any row comes back matters. With no matching row, the else branch hides
             ' and unchecks the marker.

@@ -22,7 +22,7 @@ Public Class TF13
     ''' Yes, otherwise hidden and cleared, so a checkbox is visible exactly while its picture is
     ''' marked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Load looks rows up by ImageName, while marking and unmarking write by ChkBoxName;

@@ -38,7 +38,7 @@ Public Class TF2
     ''' Rebuilds the check boxes from the database, so choices made earlier are shown again when the
     ''' form is reopened.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This finds the row by ImageName, while the click handlers write by ChkBoxName. The
             ' N9 row must also carry ChkBoxName CN9, or a choice will not show up again here.

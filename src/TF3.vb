@@ -44,7 +44,7 @@ Public Class TF3
     ''' ImageName has Stts = Yes. An exception partway leaves the later checkboxes at their designer
     ''' state (hidden and unchecked) and leaves the size unlocked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' The selection is read by ImageName here but written by ChkBoxName in the click

@@ -41,7 +41,7 @@ Public Class TF4
     ''' Rebuilds the ticks from the database each time the form loads, so selections made on an
     ''' earlier visit come back.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This reads by ImageName, while the click handlers write by ChkBoxName. Each row must
             ' therefore pair the names, N25 with CN25 and so on, or a saved selection will not

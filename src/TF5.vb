@@ -33,7 +33,7 @@ Public Class TF5
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF5_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' Selection state lives only in the Stts column, so each tick is rebuilt from the
             ' database on every load. Ticks therefore survive moving to TF4 or TF6 and back.

@@ -41,7 +41,7 @@ Public Class TF6
     ''' leaving the page and coming back. Each query reuses MyReader, so its result must be read
     ''' before the next executereader call replaces it.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Reads by ImageName, while the click handlers write by ChkBoxName. A saved choice
             ' only shows here if, for example, CN41 and N41 sit on the same row.
@@ -202,7 +202,7 @@ Public Class TF6
             If CN41.Checked = False Then
                 CN41.Checked = True
                 CN41.Visible = True
-                ' Writes by ChkBoxName, while LifeLine3_Load reads back by ImageName, so both must
+                ' Writes by ChkBoxName, while TF6_Load reads back by ImageName, so both must
                 ' name the same row.
                 executereader("update PalmMaster Set Stts=yes Where ChkBoxName = 'CN41'")
             End If

@@ -38,7 +38,7 @@ Public Class TF7
     ''' Rebuilds the eight check marks from the rows saved with Stts = Yes, so choices made before
     ''' leaving the page show again on return.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             '--------------------------------------------------------- CN49
 

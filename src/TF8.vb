@@ -40,7 +40,7 @@ Public Class TF8
     ''' Restores the ticks from the database, so coming back here through Previous or Next shows the
     ''' picks made before.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF8_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' Only whether a row comes back matters; the ID itself is not used. Each executereader

@@ -41,7 +41,7 @@ Public Class TF9
     ''' Restores each checkbox from the table. Any exception stops the remaining checks and skips
     ''' the size lock.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TF9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Selection is read by ImageName here but written by ChkBoxName in the click handlers.
             ' Each table row must therefore pair N65 with CN65, and so on, or a saved selection

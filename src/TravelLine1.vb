@@ -30,10 +30,10 @@ Public Class TravelLine1
         End Try
     End Sub
     ''' <summary>
-    ''' This handles this form's own Load event despite its name, and reads the saved state of all
+    ''' This handles this form's own Load event, and reads the saved state of all
     ''' eight choices.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TravelLine1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             ' A checkbox is shown and ticked only when a row for its picture has Stts = Yes, and

@@ -38,7 +38,7 @@ Public Class Triangles1
     ''' Rebuilds each check box from the stored Stts values, so what is shown always matches the
     ''' table when the screen opens.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Triangles1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load finds a marking by ImageName 'Tn', but the click handlers store it by
             ' ChkBoxName 'CTn'. Each PalmMaster row must carry both names, T1 with CT1 and so on,

@@ -30,7 +30,7 @@ Public Class Triangles2
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Triangles2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load looks a row up by ImageName, but the click handlers save by ChkBoxName. Each
             ' sign's row must carry both ImageName 'Tn' and ChkBoxName 'CTn' for a saved choice to

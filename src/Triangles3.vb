@@ -29,7 +29,7 @@ Public Class Triangles3
     ''' boxes' Click event, so the untick handlers below do not fire here. If a triangle has no Stts
     ''' = Yes row, its box stays hidden and unticked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Triangles3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This reads rows by ImageName, while the click handlers write by ChkBoxName. Each row
             ' must pair ImageName 'Tnn' with ChkBoxName 'CTnn', or a saved choice will not show

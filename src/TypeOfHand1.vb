@@ -30,7 +30,7 @@ Public Class TypeOfHand1
     ''' Rebuilds every mark from the database on each load, so marks kept by Next show again on
     ''' return and marks cleared by Close do not.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TypeOfHand1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Marks are read by ImageName here but written by ChkBoxName in the click handlers, so
             ' both names must sit on the same row or a saved mark will not show.

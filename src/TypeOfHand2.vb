@@ -27,7 +27,7 @@ Public Class TypeOfHand2
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TypeOfHand2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rows are read here by ImageName but written on click by ChkBoxName, so each row must
             ' pair Y9 with CY9, Y10 with CY10 and so on. If a pair does not match, a saved choice

@@ -28,7 +28,7 @@ Public Class Yog1
     ''' screen. A box is shown only when its row is marked Yes, which keeps the rule that visible
     ''' means checked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='C1'")
             ' Only whether a matching row exists matters here; the ID that is read is not used.

@@ -38,7 +38,7 @@ Public Class Yog10
     ''' Brings every checkbox in line with the stored Stts, so ticks made earlier survive leaving
     ''' and reopening the page. Any error stops the remaining checks and shows a message box.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load reads the selection by ImageName, but the click handlers write it by
             ' ChkBoxName. The row with ImageName 'C73' must therefore carry ChkBoxName 'CC73' (and

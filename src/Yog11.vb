@@ -39,7 +39,7 @@ Public Class Yog11
     ''' Restores the checkbox state of all eight pictures from the database each time the page
     ''' loads, so selections made earlier reappear.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A picture counts as selected when its row has Stts = Yes, and its checkbox is both
             ' visible and checked only in that case, so a visible checkbox is the on-screen sign

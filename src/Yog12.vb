@@ -40,7 +40,7 @@ Public Class Yog12
     ''' exception skips the rest, leaving the later boxes hidden and unchecked as the designer set
     ''' them.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This reads by ImageName, but the click handlers write by ChkBoxName. Each row must
             ' therefore carry both names of one pair (C89 with CC89) for a saved selection to show

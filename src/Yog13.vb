@@ -43,7 +43,7 @@ Public Class Yog13
     ''' Rebuilds the eight ticks from the database each time the form loads, so choices saved
     ''' earlier come back when the page is reopened.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Yog13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             'Check CheckBoxes Status
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='C97'")

@@ -41,7 +41,7 @@ Public Class Yog14
     ''' Rebuilds the ticks from the database. A tick is visible only while it is checked, so a
     ''' visible tick always means "chosen".
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Status is looked up by ImageName here, but the click handlers write it by
             ' ChkBoxName. Each row's ImageName (C105) and ChkBoxName (CC105) must belong to the

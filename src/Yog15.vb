@@ -41,7 +41,7 @@ Public Class Yog15
     ''' The eight blocks differ only in the control and the name in the query. If any query throws,
     ''' the remaining ticks keep their designer state (hidden) and the size lock below is skipped.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load looks rows up by ImageName ('C113'), while the click handlers update by
             ' ChkBoxName ('CC113'). Each row must carry both matching names, or a selection saved

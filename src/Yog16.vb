@@ -34,7 +34,7 @@ Public Class Yog16
     ''' has Stts = Yes, otherwise it is hidden and cleared. Because the page rebuilds from Stts each
     ''' time it loads, leaving and reopening it keeps the user's selections.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load finds rows by ImageName, but the click handlers write by ChkBoxName. A
             ' selection only comes back when the page reopens if the row with ImageName 'C121'

@@ -34,7 +34,7 @@ Public Class Yog17
     ''' query jumps to the Catch block, leaving the remaining boxes at their designer state, hidden
     ''' and unchecked, and the size unlocked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load looks rows up by ImageName, while the click handlers write by ChkBoxName. Each
             ' row must carry both names, for example ImageName C129 with ChkBoxName CC129, or a

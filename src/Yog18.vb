@@ -33,7 +33,7 @@ Public Class Yog18
     ''' Restores the ticks from the database. A tick is shown only when its row has Stts = Yes, so
     ''' Visible and Checked always agree after load.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The saved state is read by ImageName here, but the click handlers write it by
             ' ChkBoxName. For a saved tick to reappear on load, the row with ImageName 'C137' must

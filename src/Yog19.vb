@@ -43,7 +43,7 @@ Public Class Yog19
     ''' a query fails, the catch shows the message, and the ticks not yet reached keep their
     ''' designer state, hidden and unticked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog19_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Each If tests MyReader as filled by the query just above it, so a query and its test
             ' must stay together. Any matching row is enough, and duplicate rows still give one

@@ -33,7 +33,7 @@ Public Class Yog2
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Reads here match on ImageName, but the click handlers update by ChkBoxName. Each
             ' picture's row must therefore carry both names, e.g. ImageName 'C9' with ChkBoxName

@@ -34,7 +34,7 @@ Public Class Yog21
     ''' shows its checkbox already ticked, and no row hides it unticked. A ticked checkbox is
     ''' therefore only ever visible for a stored choice.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The lookup is by ImageName, but the click handlers write by ChkBoxName. Both must
             ' name the same row, or a choice made here will not show up again when the page is

@@ -35,7 +35,7 @@ Public Class Yog22
     ''' Otherwise it stays hidden and unticked, so a hidden checkbox always means the picture is not
     ''' chosen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog22_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Load finds rows by ImageName while the picture and checkbox handlers write by
             ' ChkBoxName, so a tick survives reopening only if one row carries both ImageName

@@ -33,7 +33,7 @@ Public Class Yog23
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog23_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A tick box is shown only when its row is stored with Stts set to Yes, so a visible
             ' box is always checked and a hidden one always unchecked. Every handler below keeps

@@ -44,7 +44,7 @@ Public Class Yog24
     ''' between pages. A tick box is visible only while it is checked; every handler below keeps
     ''' that pairing.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Yes and No are the boolean literals this SQL uses for Stts. A row whose Stts is Yes
             ' means the picture is selected.

@@ -37,7 +37,7 @@ Public Class Yog25
     ''' what was chosen earlier. The designer creates every tick hidden. A tick is visible only
     ''' while it is checked, so visibility is what marks a picture as chosen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog25_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A picture counts as chosen when its row has Stts = Yes. The lookup here is by
             ' ImageName, while the picture clicks write by ChkBoxName. Each row must therefore

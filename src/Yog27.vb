@@ -32,7 +32,7 @@ Public Class Yog27
     ''' read before the next query runs. A failing query jumps to the Catch, which skips the
     ''' remaining boxes and the size lock below.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Yog27_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' A box is shown only while its row is selected. The designer starts every box hidden,
             ' and the Else branch keeps it that way when no row matches.

@@ -33,7 +33,7 @@ Public Class Yog28
   ''' Rebuilds the tick boxes from the database each time the form loads. Previous and Next close
   ''' this form, so the choices survive only in Stts.
   ''' </summary>
-  Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub Yog28_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Try
       ' The reads match on ImageName but the click handlers write by ChkBoxName, so each row must
       ' carry both, for example ImageName 'C217' with ChkBoxName 'CC217'. Otherwise a saved choice

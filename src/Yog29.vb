@@ -34,10 +34,9 @@ Public Class Yog29
     End Sub
 
     ''' <summary>
-    ''' Restores the check state of all eight boxes from the database each time the form loads. The
-    ''' Handles clause ties this handler to the form, whatever its name.
+    ''' Restores the check state of all eight boxes from the database each time the form loads.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' The load finds rows by ImageName, but the click handlers write by ChkBoxName. A box

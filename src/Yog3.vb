@@ -40,7 +40,7 @@ Public Class Yog3
     ''' saved earlier or cleared by BtnClose. A tick box is visible only while its picture is
     ''' selected; there is no visible unticked state.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The lookup here uses ImageName, but the click handlers write by ChkBoxName. Each row
             ' must pair the matching names (C17 with CC17), or a saved selection will not

@@ -28,7 +28,7 @@ Public Class Yog30
     ''' This restores saved choices when the page opens. A tick box is shown only for a row already
     ''' marked Stts = Yes, so Visible and Checked always move together: hidden means not chosen.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='C233'")
             If MyReader.Read = True Then

@@ -34,7 +34,7 @@ Public Class Yog4
     ''' Rebuilds every tick from the stored Stts each time the page loads, so a page reopened
     ''' through Previous or Next shows the earlier choices.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Rows are read here by ImageName, but the click handlers write by ChkBoxName. Each
             ' row must pair the two names (C25 with CC25), or a saved tick will not come back on

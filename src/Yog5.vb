@@ -41,7 +41,7 @@ Public Class Yog5
     ''' screen closes the form rather than hiding it. A picture counts as selected when at least one
     ''' row with its ImageName has Stts = Yes. With no such row, the box is hidden and unchecked.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This lookup goes by ImageName, while the click handlers write by ChkBoxName. So
             ' 'C33' and 'CC33' must sit on the same row, or a tick set by a click will not come

@@ -29,7 +29,7 @@ Public Class Yog7
         End Try
     End Sub
 
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog7_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Selections are kept in the database, not in the form, so every new instance rebuilds its
         ' checkboxes here from Stts. A failing query jumps to the message box. The later
         ' checkboxes then keep their designer state (hidden, unchecked) and the size lock is

@@ -44,7 +44,7 @@ Public Class yog8
     ''' Restores each check box from the saved state. A box is checked and visible only when its row
     ''' has Stts = Yes. Any other result, including a missing row, hides and clears it.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub yog8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The row is found by ImageName here, but the click handlers write by ChkBoxName. Each
             ' row must carry both names as a matching pair, e.g. ImageName 'C57' with ChkBoxName

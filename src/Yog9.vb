@@ -39,7 +39,7 @@ Public Class Yog9
     ''' Rebuilds every tick from the database rather than from form state. A closed screen comes
     ''' back as a fresh form with all boxes at their designer default (hidden, unticked).
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Yog9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' A matching row means the line was selected earlier. Load finds rows by ImageName
             ' ('C65'), while the click handlers write by ChkBoxName ('CC65'). A tick survives a

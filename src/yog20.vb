@@ -43,7 +43,7 @@ Public Class yog20
     ''' columns, for example ImageName 'C153' with ChkBoxName 'CC153', or a selection saved on click
     ''' will not reappear on load.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub yog20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Any matching row counts as selected; the ID value itself is not used.
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='C153'")

@@ -42,7 +42,7 @@ Public Class yog26
     ''' handlers. The row for image C2xx must therefore carry ChkBoxName CC2xx, or a tick set by
     ''' clicking will not show on the next load.
     ''' </summary>
-    Private Sub LifeLine3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub yog26_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'Show-Hide ChkLst Boxes
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='C201'")
