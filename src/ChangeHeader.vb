@@ -46,7 +46,6 @@ Public Class ChangeHeader
             MsgBox(ex.Message)
         End Try
     End Sub
-    Dim gg As Integer
     Private Sub tbName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbName.KeyPress
         Try
             ' An apostrophe keystroke is marked handled, so it never reaches the box.

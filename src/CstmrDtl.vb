@@ -1,6 +1,5 @@
 Public Class CstmrDtl
-    Dim gg As Integer
-    Dim nme As String
+    Dim newId As Integer
 
     ''' <summary>
     ''' Doubles each apostrophe so the value can sit inside a quoted SQL literal, e.g. O'Neil
@@ -21,19 +20,19 @@ Public Class CstmrDtl
                                  " Values('" & SqlText(tbName.Text) & "' , '" & SqlText(tbCity.Text) & "' ,'" & SqlText(tbAdd.Text) & "')")
                     ' The new customer's id is read back as the largest id in PersonInfo, so this
                     ' has to follow the insert.
-                    gg = execute_scalar("select max(id) from PersonInfo")
+                    newId = execute_scalar("select max(id) from PersonInfo")
                     ' Links the new customer to every PalmMaster row whose Stts is Yes.
-                    executenonquery("insert into PrintMaster(CustomerID,PalmMasterID)select " & gg & " as CustomerID,ID from PalmMaster where Stts=Yes")
+                    executenonquery("insert into PrintMaster(CustomerID,PalmMasterID)select " & newId & " as CustomerID,ID from PalmMaster where Stts=Yes")
                     MsgBox("Record saved ")
                     ' The LastPerson row with TtlId=3 holds the last person edited; the Load
                     ' handler refills the form from it.
-                    executenonquery("update LastPerson set ID='" & gg & "', PrsnName='" & SqlText(tbName.Text) & "',PrsnCity='" & SqlText(tbCity.Text) & "',PrsnAdd='" & SqlText(tbAdd.Text) & "' where TtlId=3")
-                    MsgBox("Your ID is " & gg)
+                    executenonquery("update LastPerson set ID='" & newId & "', PrsnName='" & SqlText(tbName.Text) & "',PrsnCity='" & SqlText(tbCity.Text) & "',PrsnAdd='" & SqlText(tbAdd.Text) & "' where TtlId=3")
+                    MsgBox("Your ID is " & newId)
                     Clear(Me)
                     ComboBox1.Items.Clear()
                     entry_combo("select id from PersonInfo", ComboBox1)
                     tbName.Focus()
-                    executereader("select * from PersonInfo where id=" & gg & "")
+                    executereader("select * from PersonInfo where id=" & newId & "")
                     If MyReader.Read Then
                         ' Shows the saved person's name in the main window's title.
                         PalmMaster.Text = "Palm Master [" & MyReader("PrsnName") & "]"
@@ -46,10 +45,8 @@ Public Class CstmrDtl
             ElseIf Button1.Text = "Update" Then
                 ' The selected ID goes into the SQL unquoted, as a number.
                 If (ComboBox1.Text <> "" And ComboBox1.Text.Trim <> "") Then
-                    Dim jk As String
                     If (tbName.Text <> "" And tbName.Text.Trim <> "") Then
-                        jk = MsgBox("Do You Wish To Update This Record?", MsgBoxStyle.YesNo)
-                        If jk = vbYes Then
+                        If MsgBox("Do You Wish To Update This Record?", MsgBoxStyle.YesNo) = vbYes Then
                             executenonquery("update PersonInfo set PrsnName='" & SqlText(tbName.Text) & "',PrsnCity='" & SqlText(tbCity.Text) & "',PrsnAdd='" & SqlText(tbAdd.Text) & "' where id=" & ComboBox1.Text & "")
                             ' Old links are deleted before the re-insert below, so the customer
                             ' ends up linked only to the rows active now, with no duplicates.

@@ -1,6 +1,4 @@
 Public Class DltCstmrDtl
-    Dim lk As Integer = 90
-    Dim gg As Integer
     Dim nme As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
     End Sub
@@ -58,11 +56,9 @@ Public Class DltCstmrDtl
         End Try
     End Sub
     Private Sub btnDlt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDlt.Click
-        Dim reply As String
         Try
             If Me.ComboBox1.Text <> "" And Me.ComboBox1.Text.Trim <> "" Then
-                reply = MsgBox("Do You Wish To Delete This Record?", MsgBoxStyle.YesNo)
-                If reply = MsgBoxResult.Yes Then
+                If MsgBox("Do You Wish To Delete This Record?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     ' Read the name before the delete, while the row still exists; it is needed to
                     ' test the main window title afterwards.
                     Call executereader("select * from PersonInfo where id=" + Me.ComboBox1.Text + "")

@@ -23,14 +23,12 @@ Module Module1
     ''' <summary>
     ''' Runs the query and moves to its first row; nothing is handed back to the caller.
     ''' </summary>
-    Sub executereaderx(ByVal s As String)
+    Sub executereaderx(ByVal sql As String)
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
-            Dim myCmdBill As New SqlCommand(s, conn)
-            Dim myreaderBill As SqlDataReader
-            myreaderBill = myCmdBill.ExecuteReader
-            myreaderBill.Read()
+            Dim cmd As New SqlCommand(sql, conn)
+            cmd.ExecuteReader.Read()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -40,35 +38,35 @@ Module Module1
     ''' Leaves the result in the shared MyReader for the caller to read next. Each call opens its
     ''' own connection, so an earlier reader that is still open does not block this one.
     ''' </summary>
-    Sub executereader(ByVal s As String)
+    Sub executereader(ByVal sql As String)
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
-            Dim myCmdBill As New SqlCommand(s, conn)
-            MyReader = myCmdBill.ExecuteReader
+            Dim cmd As New SqlCommand(sql, conn)
+            MyReader = cmd.ExecuteReader
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
-    Sub executenonquery(ByVal s As String)
+    Sub executenonquery(ByVal sql As String)
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
-            Dim myCmdBill As New SqlCommand(s, conn)
-            myCmdBill.ExecuteNonQuery()
+            Dim cmd As New SqlCommand(sql, conn)
+            cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
-    Function execute_scalar(ByVal s As String) As Object
+    Function execute_scalar(ByVal sql As String) As Object
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
-            Dim myCmdBill As New SqlCommand(s, conn)
-            execute_scalar = myCmdBill.ExecuteScalar
+            Dim cmd As New SqlCommand(sql, conn)
+            execute_scalar = cmd.ExecuteScalar
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -76,14 +74,14 @@ Module Module1
         End Try
     End Function
 
-    Sub entry_combo(ByVal s As String, ByVal combo As ComboBox)
+    Sub entry_combo(ByVal sql As String, ByVal combo As ComboBox)
         Try
             Dim conn As New SqlConnection(My.Settings.Palm1ConnectionString)
             conn.Open()
-            Dim myCmdBill As New SqlCommand(s, conn)
-            Dim myreaderBill As SqlDataReader = myCmdBill.ExecuteReader
-            Do While myreaderBill.Read
-                combo.Items.Add(myreaderBill(0))
+            Dim cmd As New SqlCommand(sql, conn)
+            Dim reader As SqlDataReader = cmd.ExecuteReader
+            Do While reader.Read
+                combo.Items.Add(reader(0))
             Loop
             conn.Close()
         Catch ex As Exception
@@ -91,8 +89,8 @@ Module Module1
         End Try
     End Sub
 
-    Sub Clear(ByVal frm As Control)
-        For Each ctl As Control In frm.Controls
+    Sub Clear(ByVal parent As Control)
+        For Each ctl As Control In parent.Controls
             If TypeOf ctl Is TextBoxBase Then
                 ctl.Text = ""
             Else

@@ -1,7 +1,5 @@
 Public Class OpenCstmrDtl
 
-    Dim gg As Integer
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If ComboBox1.Text <> "" Then

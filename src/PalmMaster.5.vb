@@ -86,15 +86,15 @@ Partial Public Class PalmMaster
 
     Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
         Try
-            Dim opslct As String
-            opslct = MsgBox("Do you wish to exit this program?", MsgBoxStyle.YesNo)
+            Dim answer As String
+            answer = MsgBox("Do you wish to exit this program?", MsgBoxStyle.YesNo)
 
-            If opslct = vbYes Then
+            If answer = vbYes Then
                 ' Clears the selection flag on every row, so the next session starts with no
                 ' readings selected for print.
                 executereader("update PalmMaster Set Stts=No Where Id>0")
                 Me.Close()
-            ElseIf opslct = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 
@@ -115,14 +115,14 @@ Partial Public Class PalmMaster
                     ' Row TtlId=3 of LastPerson holds the person the printout is for. Single
                     ' quotes are doubled so a name containing an apostrophe stays one SQL string
                     ' literal.
-                    executenonquery("update LastPerson set PrsnName='" & nme.ToString.Replace("'", "''") & "' where TtlId=3")
+                    executenonquery("update LastPerson set PrsnName='" & nme.Replace("'", "''") & "' where TtlId=3")
 
                 Else
 
                     ' With no name set yet, the modal dialog runs first. The name is stored only
                     ' after it closes.
                     FormNwNme.ShowDialog()
-                    executenonquery("update LastPerson set PrsnName='" & nme.ToString.Replace("'", "''") & "' where TtlId=3")
+                    executenonquery("update LastPerson set PrsnName='" & nme.Replace("'", "''") & "' where TtlId=3")
                 End If
                 wait.Show()
                 ' The language radio button decides which selection form is used: PrintSlctn for

@@ -3,16 +3,16 @@ Public Class PrintSlctn
     ''' <summary>
     ''' Stays Nothing if the LastPerson query returns no row.
     ''' </summary>
-    Dim asdf As String
+    Dim lastPersonName As String
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim mb As String = MsgBox("Do you wish to exit this form?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("Do you wish to exit this form?", MsgBoxStyle.YesNo)
 
-            If mb = vbYes Then
+            If answer = vbYes Then
                 Me.Close()
                 ' Resets the stored person to a single space on exit.
                 executenonquery("update HeaderInfo set LastPerson=' 'where id=1")
-            ElseIf mb = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception
@@ -24,11 +24,11 @@ Public Class PrintSlctn
         Try
             executereader("select PrsnName from LastPerson where TtlId=3")
             If MyReader.Read Then
-                asdf = CStr(MyReader("PrsnName"))
+                lastPersonName = CStr(MyReader("PrsnName"))
             End If
             ' The person is recorded only when the main form's title differs from "Palm Master".
             If Not PalmMaster.Text = "Palm Master" Then
-                executenonquery("update HeaderInfo set LastPerson='" + Replace(asdf, "'", "''") + "'where id=1")
+                executenonquery("update HeaderInfo set LastPerson='" + Replace(lastPersonName, "'", "''") + "'where id=1")
             End If
             ' The fills come after the update so the report shows the new name. ClearBeforeFill
             ' drops rows from earlier loads.

@@ -1,5 +1,5 @@
 Public Class PrintSlctnH
-    Dim  asdf As String
+    Dim lastPersonName As String
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
             Dim answer As String = (MsgBox("Do you wish to exit this form?", MsgBoxStyle.YesNo))
@@ -17,12 +17,12 @@ Public Class PrintSlctnH
         Try
             executereader("select PrsnName from LastPerson where TtlId=3")
             If MyReader.Read Then
-                asdf = MyReader("PrsnName")
+                lastPersonName = MyReader("PrsnName")
             End If
             If PalmMaster.Text <> "Palm Master" Then
                 ' Doubling single quotes keeps a name containing an apostrophe from ending the SQL
                 ' string literal.
-                executenonquery("update HeaderInfo set LastPerson='" & Replace(asdf, "'", "''") & "'where id=1")
+                executenonquery("update HeaderInfo set LastPerson='" & Replace(lastPersonName, "'", "''") & "'where id=1")
             End If
             ' Fill HeaderInfo only after the update above, so the report header shows the name
             ' just recorded.

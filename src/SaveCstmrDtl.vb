@@ -1,6 +1,5 @@
 Public Class SaveCstmrDtl
-    Private gg As Integer
-    Private nme As String
+    Private savedId As Integer
     Public Sub New()
 
         ' This call is required by the designer.
@@ -17,7 +16,7 @@ Public Class SaveCstmrDtl
                     PalmMaster.nme = tbName.Text
                     PalmMaster.Text = "Palm Master [" & tbName.Text & "]"
                     executenonquery("Insert Into PersonInfo(ID,PrsnName,PrsnCity,PrsnAdd)  Values(" & ComboBox1.Text & ",'" & tbName.Text.Replace("'", "''") & "' , '" & tbCity.Text.Replace("'", "''") & "' ,'" & tbAdd.Text.Replace("'", "''") & "')")
-                    gg = ComboBox1.Text
+                    savedId = ComboBox1.Text
                     executenonquery("insert into PrintMaster(CustomerID,PalmMasterID)select " & ComboBox1.Text & " as CustomerID,ID from PalmMaster where Stts=Yes")
                     MsgBox("Record Successfully saved ")
                     executenonquery("update LastPerson set ID='" & ComboBox1.Text & "', PrsnName='" & tbName.Text.Replace("'", "''") & "',PrsnCity='" & tbCity.Text.Replace("'", "''") & "',PrsnAdd='" & tbAdd.Text.Replace("'", "''") & "' where TtlId=3")
@@ -25,7 +24,7 @@ Public Class SaveCstmrDtl
                     Clear(Me)
                     ComboBox1.Text = ""
                     tbName.Focus()
-                    executereader("select * from PersonInfo where id=" & gg & "")
+                    executereader("select * from PersonInfo where id=" & savedId & "")
                     If MyReader.Read Then PalmMaster.Text = "Palm Master [" & MyReader("PrsnName") & "]"
                     Me.Close()
 
