@@ -57,8 +57,7 @@ Public Class Harness
     End Sub
 
     Public Shared Sub Click(box As Form, button As String)
-        Dim found = box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button)
-        found.PerformClick()
+        box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
     End Sub
 
     ''' <summary>A control or menu item of a form, by its designer name.</summary>
@@ -75,8 +74,8 @@ Public Class Harness
     Private Shared Sub modalTimer_Tick(sender As Object, e As EventArgs) Handles modalTimer.Tick
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If box Is Nothing OrElse answers.Count = 0 Then Return
-        Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(box)))
+        Dim textField = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If textField IsNot Nothing Then Messages.Add(CStr(textField.GetValue(box)))
         answers.Dequeue()(box)
         If answers.Count = 0 Then modalTimer.Stop()
     End Sub

@@ -12,10 +12,10 @@ Public Class HelpRemedyTests
         Assert.That(main.Label2.Text, [Is].EqualTo(CStr(id)))
     End Sub
 
-    Private Shared Sub AssertRemedy(main As PalmMaster, q As String, lang As String)
+    Private Shared Sub AssertRemedy(main As PalmMaster, remedyItem As String, lang As String)
         Dim frm = main.MdiChildren.OfType(Of Remedy)().Single()
-        Assert.That(frm.Label1.Text, [Is].EqualTo(CType(Harness.Member(main, q), ToolStripMenuItem).Text))
-        Assert.That(frm.richHlpTxt.Text, [Is].EqualTo(Harness.Scalar("select R_A_" & lang & " from Rmdy where R_Q_" & lang & "='" & CType(Harness.Member(main, q), ToolStripMenuItem).Text & "'")))
+        Assert.That(frm.Label1.Text, [Is].EqualTo(CType(Harness.Member(main, remedyItem), ToolStripMenuItem).Text))
+        Assert.That(frm.richHlpTxt.Text, [Is].EqualTo(Harness.Scalar("select R_A_" & lang & " from Rmdy where R_Q_" & lang & "='" & CType(Harness.Member(main, remedyItem), ToolStripMenuItem).Text & "'")))
         Assert.That(frm.cb1.Checked, [Is].True)
     End Sub
 
@@ -48,18 +48,18 @@ Public Class HelpRemedyTests
     <Test, Apartment(Threading.ApartmentState.STA)>
     Public Sub EachRemedyShowsItsTextAndSelectsItsIdForPrint(<Range(1, 19)> n As Integer)
         Dim main = Harness.Start()
-        Dim q = "q" & n
-        CType(Harness.Member(main, q), ToolStripMenuItem).PerformClick()
+        Dim remedyItem = "q" & n
+        CType(Harness.Member(main, remedyItem), ToolStripMenuItem).PerformClick()
         Harness.Pump()
-        AssertRemedy(main, q, "E")
+        AssertRemedy(main, remedyItem, "E")
         Assert.That(Harness.Scalar("select ID from PalmMaster where Stts=1"), [Is].EqualTo(931 + n))
         Assert.That(Harness.Scalar("select count(*) from PalmMaster where Stts=1"), [Is].EqualTo(1))
         Assert.That(main.Label3.Text, [Is].EqualTo(CStr(931 + n)))
         main.MdiChildren.OfType(Of Remedy)().Single().BtnClose.PerformClick()
         main.HindiToolStripMenuItem.PerformClick()
-        CType(Harness.Member(main, q), ToolStripMenuItem).PerformClick()
+        CType(Harness.Member(main, remedyItem), ToolStripMenuItem).PerformClick()
         Harness.Pump()
-        AssertRemedy(main, q, "H")
+        AssertRemedy(main, remedyItem, "H")
         Assert.That(Harness.Messages, [Is].Empty)
     End Sub
 

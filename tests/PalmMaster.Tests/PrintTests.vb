@@ -18,9 +18,9 @@ Public Class PrintTests
         main.q1.PerformClick()
         Harness.Pump()
         Harness.OnDialog(Sub(dlg)
-                             Dim nw = DirectCast(dlg, FormNwNme)
-                             nw.txtName.Text = "Ravi O'Neil"
-                             nw.btnShow.PerformClick()
+                             Dim nameForm = DirectCast(dlg, FormNwNme)
+                             nameForm.txtName.Text = "Ravi O'Neil"
+                             nameForm.btnShow.PerformClick()
                          End Sub)
         main.PrintToolStripMenuItem1.PerformClick()
         Harness.Pump(500)

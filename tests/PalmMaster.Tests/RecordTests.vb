@@ -200,7 +200,7 @@ Public Class RecordTests
     Public Sub ExitAsksThenClearsSelectionsAndClosesPalmMasterWithItsHelperWindows()
         Dim main = Harness.Start()
         Module1.executenonquery("update PalmMaster set Stts=1 where ID in (5,932)")
-        Dim cd = F.CheckCD, ld = F.Loading
+        Dim checkCdForm = F.CheckCD, loadingForm = F.Loading
         Harness.Answer("No")
         main.ExitToolStripMenuItem1.PerformClick()
         Harness.Pump()
@@ -211,7 +211,7 @@ Public Class RecordTests
         Assert.That(Harness.Messages, [Is].EqualTo({"Do you wish to exit this program?", "Do you wish to exit this program?"}))
         Assert.That(Count("select count(*) from PalmMaster where Stts=1"), [Is].EqualTo(0))
         Assert.That(main.IsDisposed, [Is].True)
-        Assert.That(cd.IsDisposed AndAlso ld.IsDisposed, [Is].True)
+        Assert.That(checkCdForm.IsDisposed AndAlso loadingForm.IsDisposed, [Is].True)
         Dim again = Harness.Start()
         Assert.That(again, [Is].Not.SameAs(main))
         Assert.That(again.Visible, [Is].True)
