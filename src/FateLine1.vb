@@ -546,14 +546,14 @@ Public Class FateLine1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Str As String
-            Str = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Str = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern resets every row whose ImageName starts with F, not just F1 to
                 ' F8. Any other row with such a name also loses its selection.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'F%'")
                 Me.Close()
-            ElseIf Str = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves both the selections and the form as they were.
                 Exit Sub
             End If

@@ -566,18 +566,18 @@ Public Class FateLine2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim S As String
+            Dim answer As String
             ' The MsgBox result is compared against vbYes and vbNo. Only Yes clears the selections
             ' and closes the form; any other answer leaves both the database and the form
             ' unchanged.
-            S = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If S = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Only rows whose ImageName starts with F are cleared. Moving to the previous or
                 ' next screen does not clear anything, so selections stay stored across the
                 ' fate-line screens and are dropped only through this confirmation.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'F%'")
                 Me.Close()
-            ElseIf S = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -517,15 +517,14 @@ Public Class FateLine4
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' 6 and 7 are the MsgBoxResult values for Yes and No. The result is held as a String
-            ' and compared with these numbers.
-            If result = 6 Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' The answer is held as a String and compared with vbYes and vbNo.
+            If answer = vbYes Then
                 ' Clears every row whose ImageName starts with F, not only F25 to F32. This
                 ' matches the warning that all selected fate lines are cancelled.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'F%'")
                 Me.Close()
-            ElseIf result = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -534,15 +534,15 @@ Public Class FateLine5
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim MsgRes As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Choices are cleared only on Yes. The Previous and Next buttons close this page
             ' without touching Stts, so those choices survive.
-            If MsgRes = MsgBoxResult.Yes Then
+            If answer = MsgBoxResult.Yes Then
                 ' Clears every row whose ImageName starts with F, not only F33 to F40. Choices
                 ' made on the other fate-line pages are reset too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'F%'")
                 Me.Close()
-            ElseIf MsgRes = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 ' On No the page stays open and every saved choice is kept.
                 Exit Sub
             End If

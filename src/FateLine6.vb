@@ -369,8 +369,8 @@ Public Class FateLine6
         Try
             ' Only Yes clears the choices and closes the form. No leaves both the form and the
             ' saved choices unchanged.
-            Dim msg As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Fate Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Every row whose ImageName starts with F is reset to Stts No, not only F41 to
                 ' F47, so other pages whose image names start with F lose their choices too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'F%'")
@@ -378,7 +378,7 @@ Public Class FateLine6
                 ' stays open and the error is shown.
                 Me.Close()
                 Exit Sub
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -513,11 +513,11 @@ Public Class HeadLine1
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim str As String
+            Dim answer As String
 
             'If Close button Clicked the Selection marked by the Palm Master will be Reset
-            str = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If str = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The reset matches by pattern and ID rather than by the eight checkbox names. It
                 ' clears every row whose ImageName starts with H and whose ID is from 84 to 130
                 ' (47 IDs), not only the rows behind H1 to H8.
@@ -525,7 +525,7 @@ Public Class HeadLine1
                 ' Choices are cleared in the database before the form closes. If the update
                 ' throws, the form stays open.
                 Me.Close()
-            ElseIf str = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves the form and every stored choice as it is.
                 Exit Sub
             End If

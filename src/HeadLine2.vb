@@ -44,11 +44,9 @@ Public Class HeadLine2
             'Making check box visible/invisible
 
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H9'")
-            Dim rd9 As Boolean
             ' Read returns True when at least one row for H9 is selected. The box is shown and
             ' checked only then, so Visible, Checked and Stts stay in step.
-            rd9 = MyReader.Read()
-            If rd9 = True Then
+            If MyReader.Read() Then
                 CH9.Checked = True
                 CH9.Visible = True
             Else
@@ -57,9 +55,7 @@ Public Class HeadLine2
             End If
             ' The same check repeats for H10 through H16, one query each.
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H10'")
-            Dim rd10 As Boolean
-            rd10 = MyReader.Read()
-            If rd10 = True Then
+            If MyReader.Read() Then
                 CH10.Checked = True
                 CH10.Visible = True
             Else
@@ -67,9 +63,7 @@ Public Class HeadLine2
                 CH10.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H11'")
-            Dim rd11 As Boolean
-            rd11 = MyReader.Read()
-            If rd11 = True Then
+            If MyReader.Read() Then
                 CH11.Checked = True
                 CH11.Visible = True
             Else
@@ -77,9 +71,7 @@ Public Class HeadLine2
                 CH11.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H12'")
-            Dim rd12 As Boolean
-            rd12 = MyReader.Read()
-            If rd12 = True Then
+            If MyReader.Read() Then
                 CH12.Checked = True
                 CH12.Visible = True
             Else
@@ -87,9 +79,7 @@ Public Class HeadLine2
                 CH12.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H13'")
-            Dim rd13 As Boolean
-            rd13 = MyReader.Read()
-            If rd13 = True Then
+            If MyReader.Read() Then
                 CH13.Checked = True
                 CH13.Visible = True
             Else
@@ -97,9 +87,7 @@ Public Class HeadLine2
                 CH13.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H14'")
-            Dim rd14 As Boolean
-            rd14 = MyReader.Read()
-            If rd14 = True Then
+            If MyReader.Read() Then
                 CH14.Checked = True
                 CH14.Visible = True
             Else
@@ -107,9 +95,7 @@ Public Class HeadLine2
                 CH14.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H15'")
-            Dim rd15 As Boolean
-            rd15 = MyReader.Read()
-            If rd15 = True Then
+            If MyReader.Read() Then
                 CH15.Checked = True
                 CH15.Visible = True
             Else
@@ -117,9 +103,7 @@ Public Class HeadLine2
                 CH15.Checked = False
             End If
             executereader("select ID from PalmMaster Where Stts = Yes and ImageName='H16'")
-            Dim rd16 As Boolean
-            rd16 = MyReader.Read()
-            If rd16 = True Then
+            If MyReader.Read() Then
                 CH16.Checked = True
                 CH16.Visible = True
             Else
@@ -239,9 +223,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H9'")
-            Dim rdH9 As Boolean
-            rdH9 = MyReader.Read()
-            If rdH9 = True Then
+            If MyReader.Read() Then
                 ' The language is read from the main form at click time. A language change applies
                 ' the next time a picture is clicked.
                 If PalmMaster.rbEnglish.Checked = True Then
@@ -293,9 +275,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H10'")
-            Dim rdH10 As Boolean
-            rdH10 = MyReader.Read()
-            If rdH10 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -340,9 +320,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H11'")
-            Dim rdH11 As Boolean
-            rdH11 = MyReader.Read()
-            If rdH11 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -387,9 +365,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H12'")
-            Dim rdH12 As Boolean
-            rdH12 = MyReader.Read()
-            If rdH12 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -433,9 +409,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H13'")
-            Dim rdH13 As Boolean
-            rdH13 = MyReader.Read()
-            If rdH13 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -479,9 +453,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H14'")
-            Dim rdH14 As Boolean
-            rdH14 = MyReader.Read()
-            If rdH14 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -525,9 +497,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H15'")
-            Dim rdH15 As Boolean
-            rdH15 = MyReader.Read()
-            If rdH15 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -571,9 +541,7 @@ Public Class HeadLine2
             lblHdng.Text = ""
             RichTextBox1.Text = ""
             executereader("Select * From PalmMaster Where ImageName = 'H16'")
-            Dim rdH16 As Boolean
-            rdH16 = MyReader.Read()
-            If rdH16 = True Then
+            If MyReader.Read() Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -598,19 +566,19 @@ Public Class HeadLine2
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
 
-            Dim b As String
-            ' The box offers only Yes and No, so b holds one of those two answers.
-            b = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String
+            ' The box offers only Yes and No, so answer holds one of those two answers.
+            answer = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
             ' Yes sets Stts to No for every row whose ImageName starts with H and whose id is from
             ' 84 to 130 inclusive. That covers any such row in the range, not only H9 to H16.
-            If b = vbYes Then
+            If answer = vbYes Then
                 'updating records in DB
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'H%'and id>83 and id<131")
                 ' The page closes only after the reset, so if the update fails the page stays open
                 ' with the error shown.
                 Me.Close()
-            ElseIf b = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves the selections and the page as they are.
                 Exit Sub
             End If

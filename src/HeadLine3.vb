@@ -505,17 +505,17 @@ Public Class HeadLine3
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
+            Dim answer As String
             ' Only this confirmed exit clears selections. The Previous and Next buttons close the
             ' page without touching Stts, so ticks carry across pages.
-            msg = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
-            If msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
+            If answer = vbYes Then
                 ' The filter clears every row whose ImageName starts with H and whose id is 84
                 ' through 130, which is 47 ids. Confirming here therefore drops head-line
                 ' selections made on the other head-line pages too, not just H17 to H24.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'H%'and id>83 and id<131")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves the page open with every selection intact.
                 Exit Sub
             End If

@@ -521,16 +521,16 @@ Public Class HeadLine4
     ''' out. Choosing No returns without touching the database, so all ticks stay as they are.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim Msg As String
+        Dim answer As String
         Try
-            Msg = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The filter covers ids 84 through 130 whose ImageName starts with H. That is up
                 ' to 47 rows, not only this page's eight names, so matching rows outside H25 to
                 ' H32 are reset as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'H%'and id>83 and id<131")
                 Me.Close()
-            ElseIf Msg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -434,11 +434,11 @@ Public Class HeadLine6
     ''' No leaves both the form and the database untouched.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim Result As String
+        Dim answer As String
         Try
-            ' Style 4 asks for Yes and No buttons only, so the dialog has no Cancel button.
-            Result = CStr(MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", 4))
-            If Result = vbYes Then
+            ' YesNo asks for Yes and No buttons only, so the dialog has no Cancel button.
+            answer = MsgBox("If You Close This Page, All Selected Head Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Clears Stts for every row whose ImageName starts with H and whose id lies
                 ' between 84 and 130 inclusive, which is 47 ids. That range is far wider than the
                 ' seven rows on this screen, so head-line choices made on the other head-line
@@ -447,7 +447,7 @@ Public Class HeadLine6
                 ' The form closes only after the update succeeds. If the update throws, the form
                 ' stays open with its selections shown and the error is displayed.
                 Me.Close()
-            ElseIf Result = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -533,14 +533,13 @@ Public Class Head_Life1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim s As String = MsgBox("If You Close This Page, All Selected Head Line joined to Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' 6 is the Yes result and 7 is No.
-            If s = 6 Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Head Line joined to Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Resets rows whose ImageName starts with H_L and whose id is from 131 to 146
                 ' inclusive. Rows outside that id range keep their Stts.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'H_L%' and id>130 and id<147")
                 Me.Close()
-            ElseIf s = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -438,15 +438,15 @@ Public Class Head_Life2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
-            msg = MsgBox("If You Close This Page, All Selected Head Line joined to Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Head Line joined to Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This resets only rows whose ImageName starts with H_L and whose id is between
                 ' 131 and 146 inclusive, which is 16 ids. Rows outside that id range keep their
                 ' Stts.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'H_L%' and id>130 and id<147")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -534,19 +534,19 @@ Public Class Head_s_Life1
     ''' nothing changes and the page stays open.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim Sbm As String
+        Dim answer As String
         Try
-            ' Sbm holds the answer as text, and comparing it with vbYes and vbNo converts it back.
+            ' answer is held as text, and comparing it with vbYes and vbNo converts it back.
             ' This relies on Option Strict being off.
-            Sbm = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
-            If Sbm = vbYes Then
+            If answer = vbYes Then
                 ' Clears every row whose ImageName starts with HsL, and does so before the form
                 ' closes. Next and Head Line Joined To Life Line leave the stored selections as
                 ' they are.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HsL%'")
                 Me.Close()
-            ElseIf Sbm = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -514,15 +514,15 @@ Public Class Head_s_Life2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Rslt As String
-            Rslt = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Rslt = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Resets every row whose ImageName begins with HsL, not only HsL9 to HsL16. The
                 ' update comes before Close, so if it fails the screen stays open with its choices
                 ' and the error is shown.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HsL%'")
                 Close()
-            ElseIf Rslt = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No keeps the form open and every choice as it was.
                 Exit Sub
             End If

@@ -10,8 +10,8 @@ Public Class Head_s_Life3
             ' MdiParent is set before Show so Head_s_Life2 opens inside PalmMaster. This form
             ' closes last, after the other is already showing.
             Head_s_Life2.MdiParent = PalmMaster : Head_s_Life2.Show() : Head_s_Life2.Focus() : Me.Close()
-        Catch EX As Exception
-            MsgBox(EX.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -382,15 +382,15 @@ Public Class Head_s_Life3
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim strClose As String
-            strClose = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If strClose = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Head Line Saparated From Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern matches every ImageName starting with HsL, so it also clears
                 ' any such rows beyond the six pictures on this screen. Close comes after the
                 ' update: if the update throws, the Catch skips Close and the form stays open.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HsL%'")
                 Me.Close()
-            ElseIf strClose = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves both the stored choices and the form unchanged.
                 Exit Sub
             End If

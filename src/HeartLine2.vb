@@ -547,20 +547,19 @@ Public Class HeartLine2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            ' MsgBox returns a MsgBoxResult, stored here as its number as text: "6" for Yes, "7"
-            ' for No.
-            Dim btn As String = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' MsgBox returns a MsgBoxResult, stored here as its number as text.
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
-            ' On Yes, 6, selections are cleared before the form closes, so a failing update keeps
+            ' On Yes, selections are cleared before the form closes, so a failing update keeps
             ' the page open.
-            If btn = 6 Then
+            If answer = vbYes Then
                 ' The LIKE pattern matches every ImageName starting with HR, not only HR9 to HR16.
                 ' It clears any such row regardless of which page set it.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HR%'")
                 Close()
 
-            ElseIf btn = 7 Then
-                ' On No, 7, nothing changes. A YesNo box returns no other value.
+            ElseIf answer = vbNo Then
+                ' On No, nothing changes. A YesNo box returns no other value.
                 Exit Sub
 
             End If

@@ -526,9 +526,9 @@ Public Class HeartLine3
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim dlgResult As String
-            dlgResult = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If dlgResult = MsgBoxResult.Yes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = MsgBoxResult.Yes Then
                 ' The reset is not limited to HR17 to HR24. Every row whose ImageName matches the
                 ' HR pattern is set back to No, including rows chosen on the other heart-line
                 ' pages.
@@ -536,7 +536,7 @@ Public Class HeartLine3
                 ' The form closes only after the reset has run. If the update throws, the page
                 ' stays open and the message is shown.
                 Me.Close()
-            ElseIf dlgResult = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 ' No leaves both the page and the database as they were.
                 Exit Sub
             End If

@@ -492,16 +492,16 @@ Public Class HeartLine4
     End Sub
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
+            Dim answer As String
             ' The warning covers every heart-line selection, because the update below is not
             ' limited to this page.
-            msg = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with HR, not only HR25 to HR32.
                 ' Selections made on the other heart-line pages are cancelled as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HR%'")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves the form open and all selections as they were.
                 Exit Sub
             End If

@@ -493,16 +493,16 @@ Public Class HeartLine5
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
-            i = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
-            If i = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName starts with HR, not just the eight
                 ' on this screen. Choices made on the other heart-line screens are cleared too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HR%'")
                 ' The form closes only after the update. If the update throws, the message box
                 ' shows the error and the form stays open.
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves the form open and the saved choices unchanged.
                 Exit Sub
             End If

@@ -497,9 +497,9 @@ Public Class HeartLine6
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim opt As String
-            opt = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If opt = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Resets every row whose ImageName starts with HR, not only HR41 to HR48, so any
                 ' other such row that was chosen is cancelled as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HR%'")
@@ -507,7 +507,7 @@ Public Class HeartLine6
                 ' The flags are cleared before the form closes; if the update throws, the Catch
                 ' reports it and the page stays open.
                 Me.Close()
-            ElseIf opt = vbNo Then
+            ElseIf answer = vbNo Then
 
                 Exit Sub
             End If

@@ -434,17 +434,17 @@ Public Class HeartLine7
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String
+            Dim answer As String
 
-            result = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If result = MsgBoxResult.Yes Then
+            answer = MsgBox("If You Close This Page, All Selected Heart Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = MsgBoxResult.Yes Then
                 ' The pattern matches any ImageName beginning with HR, not just the seven pictures
                 ' on this page.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'HR%'")
                 ' The form closes only after the reset has been sent. If the update throws, the
                 ' catch below shows the message and the page stays open.
                 Me.Close()
-            ElseIf result = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 ' No leaves the page and the table untouched.
                 Exit Sub
             End If

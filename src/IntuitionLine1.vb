@@ -515,19 +515,18 @@ Public Class IntuitionLine1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim A As String
-            A = MsgBox("If You Close This Page, All Selected Intuition Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
-            ' MsgBox returns MsgBoxResult, where Yes is 6 and No is 7. A holds that result as
-            ' text, so the comparisons below are against "6" and "7". Any other result falls
-            ' through and leaves the page open.
-            If A = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Intuition Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
+            ' MsgBox returns MsgBoxResult, and answer holds that result as text. Any other result
+            ' falls through and leaves the page open.
+            If answer = vbYes Then
                 ' The LIKE pattern matches every row whose ImageName starts with "I", not just I1
                 ' to I8, so all such rows are reset to No in one statement.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'I%'")
                 ' This is the only path on this screen that clears the stored selections. Leaving
                 ' through Next or Previous keeps them in the table.
                 Me.Close()
-            ElseIf A = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -138,16 +138,16 @@ Public Class IntuitionLine2
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim CloseForm As String
+        Dim answer As String
         Try
-            CloseForm = MsgBox("If You Close This Page, All Selected Intuition Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Intuition Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Only Yes writes to the database. No leaves every choice in place.
-            If CloseForm = vbYes Then
+            If answer = vbYes Then
                 ' The LIKE pattern resets every row whose ImageName starts with I, not just I9 and
                 ' I10.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'I%'")
                 Me.Close()
-            ElseIf CloseForm = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception
