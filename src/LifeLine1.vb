@@ -524,16 +524,16 @@ Public Class LifeLine1
     ''' </summary>
     Private Sub BtnClose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim str As String
-            str = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
                          MsgBoxStyle.YesNo)
-            If str = vbYes Then
+            If answer = vbYes Then
                 ' This resets every row whose ImageName starts with P, not only P1 to P8, and it
                 ' runs before the form closes. If the update throws, the form stays open with the
                 ' choices still saved.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf str = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

@@ -552,16 +552,16 @@ Public Class LifeLine10
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim str As String
+            Dim answer As String
             ' MsgBox returns a MsgBoxResult. It is stored here as text and converted again for the
             ' comparisons below.
-            str = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If str = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with P, so all such rows are
                 ' reset, not only P73 to P80.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf str = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No changes nothing; the page stays open with its ticks.
                 Exit Sub
             End If

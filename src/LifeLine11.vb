@@ -8,8 +8,8 @@ Public Class LifeLine11
             LifeLine10.Focus()
             ' This form closes after the previous screen is shown.
             Me.Close()
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -21,8 +21,8 @@ Public Class LifeLine11
             ' This form is not closed here, so it stays open under the next screen.
             HeadLine1.Focus()
 
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -61,8 +61,8 @@ Public Class LifeLine11
             ' being resized.
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -136,8 +136,8 @@ Public Class LifeLine11
                 End If
             End If
 
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -172,8 +172,8 @@ Public Class LifeLine11
 
                 End If
             End If
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub P19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P83.Click
@@ -205,23 +205,23 @@ Public Class LifeLine11
 
                 End If
             End If
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim x As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If x = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears Stts on every row whose ImageName starts with P, not only the three
                 ' rows of this screen.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf x = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -238,8 +238,8 @@ Public Class LifeLine11
             P81.BorderStyle = BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'C81'")
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -251,8 +251,8 @@ Public Class LifeLine11
             P82.BorderStyle = BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'C82'")
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -264,8 +264,8 @@ Public Class LifeLine11
             P83.BorderStyle = BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'C83'")
-        Catch x As Exception
-            MsgBox(x.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

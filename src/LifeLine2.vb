@@ -343,9 +343,9 @@ Public Class LifeLine2
         Try
             ' The warning states that all selected life lines will be cancelled, so the user
             ' confirms before the reset.
-            Dim b As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Yes resets the rows and then closes. No leaves the page open with nothing changed.
-            If b = vbYes Then executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'") : Me.Close() Else : If b = vbNo Then Exit Sub
+            If answer = vbYes Then executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'") : Me.Close() Else : If answer = vbNo Then Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

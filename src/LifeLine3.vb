@@ -578,16 +578,16 @@ Public Class LifeLine3
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
-            If result = vbYes Then
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName starts with P. This clears ticks
                 ' made on the other life-line screens as well, not just P17 to P24.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 ' The form closes only on Yes; No leaves both the page and the database unchanged.
                 Me.Close()
 
-            ElseIf result = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
 
             End If

@@ -559,19 +559,19 @@ Public Class LifeLine5
 
     Private Sub BtnClose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
 
-        Dim msg As String
+        Dim answer As String
 
         Try
             ' This button is the only way this page cancels selections. The form has no border or
             ' control box, and Next and Previous close it without touching Stts, so ticks carry
             ' over between pages.
-            msg = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE 'P%' filter clears every row whose ImageName starts with P, not just
                 ' P33 to P40. Any other page keyed the same way loses its selections here too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves both the database and the page untouched.
                 Exit Sub
             End If

@@ -518,15 +518,14 @@ Public Class LifeLine6
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ch As String
-            ch = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' MsgBox returns 6 for Yes and 7 for No.
-            If ch = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'P%' matches every row whose ImageName starts with P, not just P41 to P48,
                 ' so selections made on other pages are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf ch = 7 Then
+            ElseIf answer = vbNo Then
                 ' No leaves the page open with its selections unchanged.
                 Exit Sub
             End If

@@ -559,16 +559,16 @@ Public Class LifeLine7
         Try
             ' The form has no border or title bar, so this button and the Previous and Next
             ' buttons are the only ways to leave the page.
-            Dim vchk As String
-            vchk = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Answering No leaves the page open with its choices intact. The database is changed
             ' only on Yes.
-            If vchk = vbYes Then
+            If answer = vbYes Then
                 ' The pattern 'P%' matches every row whose ImageName starts with P, not just P49
                 ' to P56. Choices made on the other life-line pages are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf vchk = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -522,14 +522,14 @@ Public Class LifeLine8
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim DlgRes As String
-            DlgRes = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If DlgRes = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Clears Stts on every row whose ImageName starts with P, meaning the choices on
                 ' all pages, not only the eight shown here.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf DlgRes = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves the database and the page unchanged.
                 Exit Sub
             End If

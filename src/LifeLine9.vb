@@ -235,9 +235,7 @@ Public Class LifeLine9
             ' Only the first matching row is used. If there is none, the heading and text stay
             ' empty.
             executereader("Select * From PalmMaster Where ImageName = 'P65'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 ' The language is read from PalmMaster at click time. Changing it does not refresh
                 ' text that is already shown until a picture is clicked again.
                 If PalmMaster.rbEnglish.Checked = True Then
@@ -284,9 +282,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P66'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -328,9 +324,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P67'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -372,9 +366,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P68'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -416,9 +408,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P69'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -460,9 +450,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P70'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -504,9 +492,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P71'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -548,9 +534,7 @@ Public Class LifeLine9
             RichTextBox1.Text = ""
 
             executereader("Select * From PalmMaster Where ImageName = 'P72'")
-            Dim b As Boolean
-            b = MyReader.Read
-            If b = True Then
+            If MyReader.Read Then
                 If PalmMaster.rbEnglish.Checked = True Then
                     lblHdng.Font = fntEnglish
                     RichTextBox1.Font = fntEnglish
@@ -574,15 +558,15 @@ Public Class LifeLine9
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
-            i = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Life Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName starts with P, not just P65 to
                 ' P72, so selections from other pages are cleared too. This runs before Close, so
                 ' a failed update leaves the page open.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'P%'")
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves both the page and the stored selections unchanged.
                 Exit Sub
             End If

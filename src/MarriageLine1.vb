@@ -494,14 +494,14 @@ Public Class MarriageLine1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
-            i = MsgBox("If You Close This Page, All Selected Marriage Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Marriage Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName beginning with V. That covers V1 to V7 and
                 ' also any other row whose name starts that way.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'V%'")
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

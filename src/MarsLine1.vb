@@ -494,15 +494,15 @@ Public Class MarsLine1
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim MsgQ As String = MsgBox("If You Close This Page, All Selected Mars Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Mars Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Any answer other than Yes leaves the page open and its marks unchanged.
-            If MsgQ = vbYes Then
+            If answer = vbYes Then
                 ' This clears every row whose ImageName matches the 'R%' pattern, not only the
                 ' eight check box names the click handlers write. It runs only through this
                 ' button, and the page has no border, so this is the only close control it shows.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'R%'")
                 Me.Close()
-            ElseIf MsgQ = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -538,21 +538,21 @@ Public Class MercuryLine1
     ''' database.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim msg As String
+        Dim answer As String
         Try
 
             ' The result is held in a String, which Option Strict Off allows, and is then compared
             ' with vbYes and vbNo.
-            msg = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
             ' Choices are cleared only on this path. Leaving by Next or Previous keeps them in the
             ' database.
-            If msg = vbYes Then
+            If answer = vbYes Then
                 ' LIKE 'M%' clears every row whose ImageName begins with M, not just M1 to M8, so
                 ' rows from other screens must not use such names.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'M%'")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' On No the form stays open and no row is changed.
                 Exit Sub
             End If

@@ -508,14 +508,14 @@ Public Class MercuryLine2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim MSGR1 As String
-            MSGR1 = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If MSGR1 = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with M. This clears the choices
                 ' made on the other mercury-line screens as well, not only M9 to M16.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'M%'")
                 Me.Close()
-            ElseIf MSGR1 = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -521,14 +521,14 @@ Public Class MercuryLine4
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String
-            result = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If result = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that begins with M, not only the eight on
                 ' this page, so all such rows lose their selection at once.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'M%'")
                 Me.Close()
-            ElseIf result = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -529,14 +529,14 @@ Public Class MercuryLine5
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim imgvar As String
-            ' MsgBox returns a MsgBoxResult, where Yes is 6 and No is 7. The result is stored here
-            ' as a String and compared back to those numbers.
-            imgvar = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If imgvar = 6 Then
+            Dim answer As String
+            ' MsgBox returns a MsgBoxResult. The result is stored here as a String and compared
+            ' with vbYes and vbNo.
+            answer = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'M%'")
                 Me.Close()
-            ElseIf imgvar = 7 Then
+            ElseIf answer = vbNo Then
                 ' No leaves the page open and keeps all selections as they are.
                 Exit Sub
             End If

@@ -513,15 +513,15 @@ Public Class MercuryLine6
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim s As String
-            s = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If s = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Mercury Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern matches every row whose ImageName starts with M, not only M41
                 ' to M48. So a Yes here clears Stts on all such rows, not just the eight shown on
                 ' this screen.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'M%'")
                 Me.Close()
-            ElseIf s = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception
