@@ -509,20 +509,20 @@ Public Class MountOfJupiter1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msgbtn As String
-            ' msgbtn holds the answer as text, and the comparisons with vbYes and vbNo convert it
+            Dim answer As String
+            ' answer holds the reply as text, and the comparisons with vbYes and vbNo convert it
             ' back to a number. Any other answer falls through and leaves the page open.
-            msgbtn = MsgBox("If You Close This Page, All Selected Mount Of Jupiter Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msgbtn = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Jupiter Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears Stts on every row whose ImageName starts with J, not only the eight
                 ' on this page. If the update throws, Close is skipped and the form stays open.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'J%'")
                 Close()
-            ElseIf msgbtn = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
-        Catch exe As Exception
-            MsgBox(exe.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

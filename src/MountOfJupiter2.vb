@@ -274,18 +274,18 @@ Public Class MountOfJupiter2
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim n As String
+        Dim answer As String
         Try
             ' Only Yes writes to the database. No, or any other answer, leaves both the rows and
             ' the form unchanged.
-            n = MsgBox("If You Close This Page, All Selected Mount Of Jupiter Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If n = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Jupiter Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'J%' matches every row whose ImageName starts with J, so this clears more
                 ' than J9 to J12. It is the only place on this screen that clears choices in bulk.
                 ' Previous and Next leave them saved.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'J%'")
                 Me.Close()
-            ElseIf n = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -203,13 +203,13 @@ Public Class MountOfLowerMars2
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
             ' No leaves every choice and this window as they are.
-            Dim CloseMsg As String = MsgBox("If You Close This Page, All Selected Mount Of Lower Mars Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If CloseMsg = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Mount Of Lower Mars Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Yes clears the status of every row whose ImageName starts with E, not only E9 to
                 ' E11, so all of them read back unticked next time.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'E%'")
                 Me.Close()
-            ElseIf CloseMsg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -245,16 +245,16 @@ Public Class MountOfMercury2
     End Sub
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ask As String
+            Dim answer As String
             ' The MsgBoxResult is converted to a string here and compared back against vbYes and
             ' vbNo.
-            ask = MsgBox("If You Close This Page, All Selected Mount Of Mercury Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ask = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Mercury Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The Like pattern resets every row whose ImageName starts with B. This covers the
                 ' images on this page and on any other page whose image names start with B.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'B%'")
                 Me.Close()
-            ElseIf ask = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -528,15 +528,15 @@ Public Class MountOfMoon1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim mgsrslt As String
-            mgsrslt = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If mgsrslt = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
 
                 ' This resets every row whose ImageName starts with G, not only G1 to G8 and not
                 ' only the rows picked in this session.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'G%'")
                 Me.Close()
-            ElseIf mgsrslt = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No changes nothing and leaves the page open.
                 Exit Sub
             End If

@@ -502,16 +502,16 @@ Public Class MountOfMoon2
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim y As String
+            Dim answer As String
             ' Yes writes No for all G rows and closes the form. No leaves both the picks and the
             ' form as they are.
-            y = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If y = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with G, not only G9 to G16, so
                 ' picks stored under any other G name are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'G%'")
                 Me.Close()
-            ElseIf y = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

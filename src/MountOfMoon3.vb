@@ -255,16 +255,16 @@ Public Class MountOfMoon3
     End Sub
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim yesno As String
+            Dim answer As String
             ' Yes resets the selections and closes the form. No leaves everything unchanged.
-            yesno = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If yesno = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Moon Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Every row whose ImageName starts with G is reset, not only G17 to G20, so
                 ' selections made on other screens with G names are cleared as well. Leaving
                 ' through the Previous button skips this reset, so selections survive navigation.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'G%'")
                 Me.Close()
-            ElseIf yesno = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

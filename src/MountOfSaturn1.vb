@@ -659,17 +659,17 @@ Public Class MountOfSaturn1
     ''' Next button closes the page but leaves them in the table.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim M As String
+        Dim answer As String
         Try
-            M = MsgBox("If You Close This Page, All Selected Mount Of Saturn Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If M = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Saturn Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Clears Stts for every row whose ImageName starts with K, which covers all eight
                 ' pictures of this page in one statement.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'K%'")
 
                 Me.Close()
 
-            ElseIf M = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No keeps the page open with every selection as it was.
                 Exit Sub
             End If

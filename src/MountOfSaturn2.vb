@@ -480,17 +480,17 @@ Public Class MountOfSaturn2
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim dr As String
+            Dim answer As String
             ' Yes clears every selection and closes the form. No leaves both the choices and the
             ' form as they are.
-            dr = MsgBox("If You Close This Page, All Selected Mount Of Saturn Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If dr = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Saturn Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with K, so this resets every
                 ' such row, not only K9 to K16. Close runs only after the update succeeds; if the
                 ' update throws, the message is shown and the form stays open with its choices.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'K%'")
                 Me.Close()
-            ElseIf dr = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -519,13 +519,13 @@ Public Class MountOfSun1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim str As String = MsgBox("If You Close This Page, All Selected Mount Of Sun Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If str = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Mount Of Sun Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' One LIKE update clears Stts on every matching row at once instead of one
                 ' checkbox at a time. This is the cancellation the prompt warns of.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'A%'")
                 Me.Close()
-            ElseIf str = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Declining leaves the form open and the ticks in the database unchanged.
                 Exit Sub
             End If

@@ -386,17 +386,17 @@ Public Class MountOfSun2
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Conditn As String
-            ' Conditn holds the dialog result as text and is compared with vbYes and vbNo. The box
+            Dim answer As String
+            ' answer holds the dialog result as text and is compared with vbYes and vbNo. The box
             ' must keep MsgBoxStyle.YesNo, or neither branch runs and nothing happens. Choosing No
             ' leaves every mark in place and the page open.
-            Conditn = MsgBox("If You Close This Page, All Selected Mount Of Sun Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Conditn = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Sun Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern matches every ImageName that starts with A, not just A9 to A14,
                 ' so any other row named that way is reset to No as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'A%'")
                 Me.Close()
-            ElseIf Conditn = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -510,9 +510,9 @@ Public Class MountOfUpperMars1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim strDel As String
-            strDel = MsgBox("If You Close This Page, All Selected Mount Of Upper Mars Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If strDel = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Upper Mars Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'D%' matches every ImageName that starts with D, not only D1 to D8. Each
                 ' matching row is set back to Stts = No.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'D%'")
@@ -520,7 +520,7 @@ Public Class MountOfUpperMars1
                 ' open and the message is shown.
                 Me.Close()
 
-            ElseIf strDel = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

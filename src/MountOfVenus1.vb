@@ -467,17 +467,17 @@ Public Class MountOfVenus1
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim chk As String
+            Dim answer As String
             ' The form has no border, so this button is the only close control on the form itself.
             ' Choices are cleared only on Yes; No leaves both the database and the page untouched.
-            chk = MsgBox("If You Close This Page, All Selected Mount Of Venus Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If chk = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Mount Of Venus Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that begins with O, not just O1 to O8, so
                 ' any other row named that way is reset as well. The page closes only if this
                 ' update succeeds.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'O%'")
                 Me.Close()
-            ElseIf chk = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

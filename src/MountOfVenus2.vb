@@ -319,15 +319,14 @@ Public Class MountOfVenus2
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            ' MsgBox returns a MsgBoxResult. 6 is MsgBoxResult.Yes and 7 is MsgBoxResult.No,
-            ' compared here after conversion to String.
-            Dim response As String = MsgBox("If You Close This Page, All Selected Mount Of Venus Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If response = 6 Then
+            ' MsgBox returns a MsgBoxResult, compared here after conversion to String.
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Mount Of Venus Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern 'O%' matches every ImageName beginning with O, so any other such row
                 ' is reset as well, not only O9 to O13.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'O%'")
                 Me.Close()
-            ElseIf response = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

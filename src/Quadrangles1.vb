@@ -417,20 +417,20 @@ Public Class Quadrangles1
     End Sub
 
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim msg As String
+        Dim answer As String
         Try
             ' Choosing No leaves the page open with the choices kept.
-            msg = MsgBox("If You Close This Page, All Selected Quadrangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Quadrangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
 
-            If msg = vbYes Then
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with Q before the form closes,
                 ' which covers all six quadrangles at once.
                 Call executereader("update PalmMaster Set Stts=No Where ImageName like 'Q%'")
                 ' The database is reset before closing, so the choices are already cancelled when
                 ' the page next loads.
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 Return
             End If
         Catch ex As Exception

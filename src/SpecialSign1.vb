@@ -486,15 +486,15 @@ Public Class SpecialSign1
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim s As String
+            Dim answer As String
             ' The form has no border, so this X button is the page's own close. Unlike Next, it
             ' cancels every chosen sign before closing.
-            s = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If s = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'L%' resets every row whose ImageName starts with L, not only L1 to L8.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'L%'")
                 Close()
-            ElseIf s = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves the page open and keeps all chosen signs.
                 Exit Sub
             End If

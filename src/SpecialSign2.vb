@@ -490,12 +490,12 @@ Partial Public Class SpecialSign2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ExitMsg As String
-            ExitMsg = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ExitMsg = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 Module1.executereader("update PalmMaster Set Stts=No Where ImageName like 'L%'")
                 Me.Close()
-            ElseIf ExitMsg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

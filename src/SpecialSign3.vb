@@ -493,15 +493,15 @@ Public Class SpecialSign3
     ''' them.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim Msg As String
+        Dim answer As String
         Try
-            Msg = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with L, not just L17 to L24. Any
                 ' other L-prefixed rows in PalmMaster are cleared here too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'L%'")
                 Me.Close()
-            ElseIf Msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves both the page and the stored selections untouched.
                 Exit Sub
             End If

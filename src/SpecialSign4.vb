@@ -500,16 +500,16 @@ Public Class SpecialSign4
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim chk As String
+            Dim answer As String
             ' Only Yes clears the selections and closes the page; No leaves both the page and the
             ' stored selections as they were.
-            chk = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If chk = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with L, not only the eight on this
                 ' page, so selections made on the other special-sign pages are cancelled too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'L%'")
                 Me.Close()
-            ElseIf chk = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -506,17 +506,16 @@ Public Class SpecialSign6
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim x As String
-            x = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' 6 and 7 are the MsgBoxResult values for Yes and No. The result passes through the
-            ' String x, so each comparison converts it back to a number. Only Yes changes
-            ' anything.
-            If x = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Special Sign Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' The result passes through the String answer, so each comparison converts it back
+            ' to a number. Only Yes changes anything.
+            If answer = vbYes Then
                 ' The LIKE pattern matches every row whose ImageName begins with L, not only L41
                 ' to L48. All of those rows are reset before the page closes.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'L%'")
                 Me.Close()
-            ElseIf x = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             Else
                 Exit Sub

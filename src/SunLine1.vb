@@ -503,17 +503,15 @@ Public Class SunLine1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim yn As String
-            Dim msg As String
-            msg = "If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?"
-            yn = MsgBox(msg, MsgBoxStyle.YesNo)
-            If yn = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName begins with S, so all eight shapes
                 ' here are reset by one statement, along with any other row sharing that prefix.
                 ' The tick boxes are not reset on screen, since the form closes next.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'S%'")
                 Me.Close()
-            ElseIf yn = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -18,10 +18,10 @@ Public Class SunLine2
             ' This page closes only after the other page has been shown and focused. If any of
             ' those steps throws, Close is skipped and the user stays here.
             Me.Close()
-        Catch exp As Exception
+        Catch ex As Exception
             ' Errors are only reported in a message box. The handler then returns and the form
             ' stays in whatever state it had reached.
-            MsgBox(exp.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -35,8 +35,8 @@ Public Class SunLine2
             SunLine3.Show()
             SunLine3.Focus()
             Me.Close()
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -121,8 +121,8 @@ Public Class SunLine2
             ' skipped when any lookup above throws.
             Me.MaximumSize = Me.Size
             Me.MinimumSize = Me.Size
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -248,8 +248,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -287,8 +287,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -323,8 +323,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -359,8 +359,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -395,8 +395,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -431,8 +431,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -467,8 +467,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -503,8 +503,8 @@ Public Class SunLine2
                     RichTextBox1.Text = MyReader("DescH")
                 End If
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -513,11 +513,11 @@ Public Class SunLine2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim val As String
+            Dim answer As String
             ' Confirmation is asked first because choosing Yes resets Stts for all matching rows
             ' at once, and that reset is not undone anywhere on this page.
-            val = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If val = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern 'S%' matches every ImageName starting with S, not just this
                 ' page's S9 to S16. Cancelling here therefore also clears sun line picks saved
                 ' from the other sun line pages, and any other row whose image name begins with S.
@@ -525,12 +525,12 @@ Public Class SunLine2
                 ' The form closes only after the reset has run. If the update throws, the catch
                 ' shows the message and the page stays open.
                 Me.Close()
-            ElseIf val = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves every selection and the form unchanged.
                 Exit Sub
             End If
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -551,8 +551,8 @@ Public Class SunLine2
             ' The database update runs last. If it throws, the box is already hidden on screen but
             ' Stts stays Yes, so the mark reappears the next time the page loads.
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS9'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -568,8 +568,8 @@ Public Class SunLine2
             S10.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS10'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -581,8 +581,8 @@ Public Class SunLine2
             S11.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS11'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -594,8 +594,8 @@ Public Class SunLine2
             S12.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS12'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -607,8 +607,8 @@ Public Class SunLine2
             S13.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS13'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -620,8 +620,8 @@ Public Class SunLine2
             S14.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS14'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -633,8 +633,8 @@ Public Class SunLine2
             S15.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS15'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -646,8 +646,8 @@ Public Class SunLine2
             S16.BorderStyle = System.Windows.Forms.BorderStyle.None
             RichTextBox1.Text = ""
             executereader("update PalmMaster Set Stts=No Where ChkBoxName = 'CS16'")
-        Catch exp As Exception
-            MsgBox(exp.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -477,14 +477,14 @@ Public Class SunLine3
         Try
             ' With YesNo the dialog has no Cancel. Any answer other than Yes leaves the page open
             ' and the selections stored.
-            Dim CloseYN As String = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If CloseYN = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with "S", not only S17 to S24, so
                 ' matching selections made on other pages are cancelled too. Only this button
                 ' cancels selections; Previous and Next leave them stored.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'S%'")
                 Me.Close()
-            ElseIf CloseYN = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

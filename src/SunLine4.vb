@@ -516,14 +516,14 @@ Public Class SunLine4
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ans1 As String
-            ans1 = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ans1 = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Sun Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'S%' matches every ImageName that starts with S, not only S25 to S32. Any
                 ' such row in PalmMaster is reset here.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'S%'")
                 Me.Close()
-            ElseIf ans1 = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception
