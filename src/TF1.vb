@@ -499,16 +499,16 @@ Public Class TF1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String
+            Dim answer As String
             ' Any answer but Yes leaves the form open and every Stts value untouched.
-            result = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If result = MsgBoxResult.Yes Then
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = MsgBoxResult.Yes Then
                 ' The '%' wildcard matches every ImageName that begins with N, so this one
                 ' statement resets all such rows in the table, not just the eight shown on this
                 ' form.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf result = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 Exit Sub
             End If
         Catch ex As Exception

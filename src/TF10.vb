@@ -515,10 +515,10 @@ Public Class TF10
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
-            msg = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
                                         MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            If answer = vbYes Then
                 ' LIKE 'N%' matches every ImageName that starts with N, not only N73 to N80. All
                 ' such rows are set to No, so choices made on other pages with N names are cleared
                 ' too.
@@ -526,7 +526,7 @@ Public Class TF10
                 ' Close runs only after the update succeeds. If the update fails, the message is
                 ' shown and the page stays open.
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves the page open with every choice unchanged.
                 Exit Sub
             End If

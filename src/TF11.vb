@@ -603,20 +603,19 @@ Public Class TF11
     ''' The only way off this page that clears choices. The user must confirm first.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim az As String
+        Dim answer As String
 
         Try
 
-            ' The MsgBoxResult is stored in a String and compared with numbers. 6 is Yes and 7 is
-            ' No.
-            az = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If az = 6 Then
+            ' The MsgBoxResult is stored in a String and compared with vbYes and vbNo.
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'N%' clears every row whose ImageName starts with N, not only N81 to N88.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 ' The page closes only after the update is sent. If it throws, the page stays open
                 ' and the choices remain.
                 Me.Close()
-            ElseIf az = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

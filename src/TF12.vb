@@ -546,15 +546,15 @@ Public Class TF12
         Try
             ' With the YesNo style, the result is only ever vbYes or vbNo, so one of the two
             ' branches below always runs.
-            Dim ch As String = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", _
                                       MsgBoxStyle.YesNo)
-            If ch = vbYes Then
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with N, not only N89 to N96.
                 ' Rows for other pages that use the same prefix are reset too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 ' No other page is opened here, unlike BtnPrv and btnNxt.
                 Me.Close()
-            ElseIf ch = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -203,15 +203,15 @@ Public Class TF13
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim MBResult As String
+            Dim answer As String
 
-            MBResult = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If MBResult = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern clears Stts on every row whose ImageName starts with N, not only N97
                 ' to N99.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf MBResult = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

@@ -512,15 +512,15 @@ Public Class TF2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim stnewdt As String
+            Dim answer As String
             ' The user must confirm, because a Yes cannot be undone from this screen.
-            stnewdt = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If stnewdt = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This resets every row whose ImageName starts with N, not only N9 to N16, so
                 ' choices made on other screens are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf stnewdt = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves the form open and the database unchanged.
                 Exit Sub
             End If

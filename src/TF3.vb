@@ -536,16 +536,16 @@ Public Class TF3
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ans As String
-            ans = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ans = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' LIKE 'N%' matches every row whose ImageName starts with N, not only N17 to N24.
                 ' Selections held in such rows for other screens are reset as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 ' The form closes only after the reset update has run. If the update throws, the
                 ' catch shows the message and the form stays open.
                 Me.Close()
-            ElseIf ans = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -532,18 +532,18 @@ Public Class TF4
     ''' Leaving by this button discards every selection, so the user is asked first.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim msg As String
+        Dim answer As String
         Try
 
-            msg = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If msg = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every ImageName that starts with N, so the reset covers all
                 ' such rows in the table, not only N25 to N32. The form closes only after the
                 ' update has run. If the update throws, the form stays open and the message is
                 ' shown.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf msg = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

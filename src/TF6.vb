@@ -523,15 +523,14 @@ Public Class TF6
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim x As String
-            x = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' 6 and 7 are the Yes and No results of MsgBox.
-            If x = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName starts with N, so this resets all
                 ' such selections, not only N41 to N48.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf x = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -553,14 +553,14 @@ Public Class TF7
         Try
             ' MsgBox returns a MsgBoxResult, and the comparisons below convert between it and this
             ' String.
-            Dim Statu As String = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Statu = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Yes clears Stts for every row whose ImageName matches 'N%', not only N49 to N56.
                 ' Only this button clears choices; Previous and Next leave them saved.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
 
                 Me.Close()
-            ElseIf Statu = vbNo Then
+            ElseIf answer = vbNo Then
 
                 ' No leaves the page open and every saved choice untouched.
                 Return

@@ -514,17 +514,17 @@ Public Class TF8
     ''' the screen and the database unchanged.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim Rslt As String
+        Dim answer As String
         Try
 
-            Rslt = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Rslt = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Thumb/Finger Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName matches 'N%', not only N57 to N64. Picks
                 ' on other pages with such names are dropped too. It runs before Close so the
                 ' clearing is done before the page goes away.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'N%'")
                 Me.Close()
-            ElseIf Rslt = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

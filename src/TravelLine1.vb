@@ -486,17 +486,17 @@ Public Class TravelLine1
     End Sub
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim result As String
+            Dim answer As String
             ' Yes clears every choice and closes the page.
-            result = MsgBox("If You Close This Page, All Selected Travel Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Travel Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Answering No leaves the page open and every choice as it was.
-            If result = MsgBoxResult.Yes Then
+            If answer = MsgBoxResult.Yes Then
                 ' The pattern matches every row whose ImageName begins with Z, not only Z1 to Z8,
                 ' so every such row is reset to No. The form closes only after this update; if it
                 ' throws, the message shows and the page stays open with its checkboxes unchanged.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'Z%'")
                 Close()
-            ElseIf result = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -536,10 +536,10 @@ Public Class Triangles1
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
 
-            Dim y As String
+            Dim answer As String
             ' Answering No leaves the form open and the table unchanged.
-            y = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If y = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
 
                 ' With % as the wildcard, this resets every row whose ImageName starts with T, not
                 ' only T1 to T8. The check boxes are not reset here, because the form closes and
@@ -547,7 +547,7 @@ Public Class Triangles1
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'T%'")
 
                 Me.Close()
-            ElseIf y = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

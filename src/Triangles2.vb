@@ -522,17 +522,17 @@ Public Class Triangles2
 
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
+            Dim answer As String
             ' Unlike Previous and Next, closing here asks first and then cancels every choice.
-            msg = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' 6 is the Yes result and 7 the No result of MsgBox. Any other reply leaves the form
-            ' open with choices kept, the same as No.
-            If msg = 6 Then                '---Checking Yes/No Response
+            answer = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' Any reply other than Yes or No leaves the form open with choices kept, the same as
+            ' No.
+            If answer = vbYes Then                '---Checking Yes/No Response
                 ' This resets every row whose ImageName starts with T, not only T9 to T16. Choices
                 ' on any screen that uses T names are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'T%'")
                 Me.Close()
-            ElseIf msg = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -352,18 +352,18 @@ Public Class Triangles3
         End Try
     End Sub
     ''' <summary>
-    ''' Asks first because closing resets the saved choices. MsgBox returns 6 for Yes and 7 for No.
+    ''' Asks first because closing resets the saved choices.
     ''' Choosing No leaves the page open and its ticks unchanged.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Msg As String
-            Msg = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Msg = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Triangles Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Matches every row whose ImageName starts with 'T', not only T17 to T22.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'T%'")
                 Me.Close()
-            ElseIf Msg = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

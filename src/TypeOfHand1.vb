@@ -485,14 +485,14 @@ Public Class TypeOfHand1
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim st As String = MsgBox("If You Close This Page, All Selected Type Of Hands Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If st = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Type Of Hands Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Matches every row whose ImageName starts with Y, so all eight types are unmarked
                 ' in one statement; any other row whose ImageName starts with Y is cleared as
                 ' well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'Y%'")
                 Me.Close()
-            ElseIf st = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves every mark and the form as they are.
                 Exit Sub
             End If

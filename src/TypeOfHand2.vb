@@ -225,14 +225,14 @@ Public Class TypeOfHand2
         ' Yes resets the saved rows and closes the form. No leaves the screen open and every
         ' choice as it is.
         Try
-            Dim ASK As String
-            ASK = MsgBox("If You Close This Page, All Selected Type Of Hand Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ASK = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Type Of Hand Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The LIKE pattern is a prefix match, so every row whose ImageName starts with Y
                 ' is reset, not only Y9 to Y14 on this screen.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'Y%'")
                 Me.Close()
-            ElseIf ASK = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

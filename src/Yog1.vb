@@ -494,16 +494,16 @@ Public Class Yog1
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim a As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Yes clears every choice before closing. No returns with the choices and the screen
             ' unchanged.
-            If a = vbYes Then
+            If answer = vbYes Then
                 ' LIKE 'C%' matches every row whose ImageName starts with C, not only C1 to C8, so
                 ' all such rows are reset here. This is the only place that clears every choice at
                 ' once.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf a = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

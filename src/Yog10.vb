@@ -528,17 +528,17 @@ Public Class Yog10
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Chk As String
+            Dim answer As String
             ' vbYesNo offers no Cancel, so the answer is either Yes or No. On No the page stays
             ' open and nothing is changed.
-            Chk = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
-            If Chk = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with C, not only C73 to C80, so
                 ' selections stored for other pictures with C-prefixed names are cancelled as
                 ' well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf Chk = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -497,11 +497,11 @@ Public Class Yog11
     ''' selection.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim i As String
+        Dim answer As String
         Try
-            i = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' A No answer leaves both the saved selections and the page as they are.
-            If i = vbYes Then
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with C, not only C81 to C88, and it
                 ' is the only place on this page that clears selections in bulk; Previous and Next
                 ' leave them saved.
@@ -509,7 +509,7 @@ Public Class Yog11
                 Me.Close()
 
 
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
 
                 Exit Sub
             End If

@@ -533,16 +533,16 @@ Public Class Yog12
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
+            Dim answer As String
             ' Only this button clears selections. Previous and Next close the form without
             ' touching Stts, so choices survive moving between pages.
-            i = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName begins with C, not only the eight
                 ' pictures on this form, so all such selections are cleared together.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

@@ -528,10 +528,9 @@ Public Class Yog13
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            ' Style 4 shows Yes and No buttons. The answer is held as a string and compared
-            ' against vbYes and vbNo below.
-            Dim strexit As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", 4)
-            If strexit = vbYes Then
+            ' The answer is held as a string and compared against vbYes and vbNo below.
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern C% resets Stts on every row whose ImageName starts with C, not just
                 ' the eight on this page. Any other page that stores choices under such names is
                 ' cleared as well.
@@ -539,7 +538,7 @@ Public Class Yog13
                 ' The form closes only after the reset succeeds. If the update throws, the message
                 ' is shown and the page stays open.
                 Me.Close()
-            ElseIf strexit = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves both the page and the stored ticks as they are.
                 Exit Sub
             End If

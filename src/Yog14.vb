@@ -532,17 +532,15 @@ Public Class Yog14
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            ' In MsgBoxResult, Yes is 6 and No is 7. The result is tested against those numbers
-            ' below.
-            Dim y As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If y = 6 Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName begins with C, not only C105 to C112.
                 ' Choices made on other pages are cancelled as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 ' The form closes only after the reset has been issued. A failing update goes to
                 ' the catch, and the page stays open.
                 Me.Close()
-            ElseIf y = 7 Then
+            ElseIf answer = vbNo Then
                 ' On No, nothing is written and the page stays as it was.
                 Exit Sub
             End If

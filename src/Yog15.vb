@@ -519,13 +519,13 @@ Public Class Yog15
             ' The button result is stored as its numeric text and compared back with vbYes and
             ' vbNo. Only Yes clears the table and closes the page; No, or any other value, leaves
             ' everything as it was.
-            Dim result As String = CInt(MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo))
-            If result = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This resets every row whose ImageName starts with C, not just C113 to C120, so
                 ' selections made on other pages are cancelled too, as the prompt warns.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf result = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -491,18 +491,18 @@ Public Class Yog16
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim msg As String
-            msg = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' MsgBox returns a MsgBoxResult, where Yes is 6 and No is 7. msg holds it as text, for
-            ' example "6", and is compared back as a number.
-            If msg = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' MsgBox returns a MsgBoxResult. answer holds it as text, for example "6", and is
+            ' compared back as a number.
+            If answer = vbYes Then
                 ' Clears Stts on every row whose ImageName starts with C, not only C121 to C128,
                 ' so selections in other rows with that prefix are cancelled too. If the update
                 ' throws, the Catch shows the message and Close is skipped, so the page stays
                 ' open.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf msg = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

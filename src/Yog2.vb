@@ -547,14 +547,14 @@ Public Class Yog2
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim yesno As String
-            yesno = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If yesno = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears every row whose ImageName starts with C, not only C9 to C16, so
                 ' selections held under any such name are cancelled too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf yesno = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

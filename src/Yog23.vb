@@ -527,13 +527,13 @@ Public Class Yog23
         Try
             ' Closing through this button discards the stored selections. The Previous and Next
             ' buttons close the page without touching them.
-            Dim A As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If A = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Yes resets Stts for every row whose ImageName starts with C, not only the eight
                 ' pictures on this page, so selections made on other pages are cleared too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf A = vbNo Then
+            ElseIf answer = vbNo Then
                 ' No leaves the page open with its selections as they are.
                 Exit Sub
             End If

@@ -570,15 +570,15 @@ Public Class Yog24
     ''' Closes the page only after the user confirms that every selection will be cancelled.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim MsgBoxText As String
+        Dim answer As String
         Try
-            MsgBoxText = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If MsgBoxText = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName begins with C, not only the eight
                 ' on this page, so any such row on other pages is cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf MsgBoxText = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Choosing No leaves the page open with all selections untouched.
                 Exit Sub
             End If

@@ -523,19 +523,19 @@ Public Class Yog25
     ''' touching Stts.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim temp As String
+        Dim answer As String
         Try
             ' The Yes and No buttons leave only two outcomes. No returns without changing
             ' anything.
-            temp = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If temp = MsgBoxResult.Yes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = MsgBoxResult.Yes Then
                 ' The pattern matches every row whose ImageName starts with C, not only C193 to
                 ' C200. Answering Yes clears those choices as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 ' The reset runs before the close. If the update throws, the catch shows the
                 ' message and the page stays open with its ticks.
                 Me.Close()
-            ElseIf temp = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -500,16 +500,16 @@ Public Class Yog27
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
-            ' The MsgBoxResult is stored in a String as its number, so "6" (Yes) and "7" (No) are
-            ' compared numerically below.
-            i = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = 6 Then
+            Dim answer As String
+            ' The MsgBoxResult is stored in a String as its number and compared numerically with
+            ' vbYes and vbNo below.
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' This clears Stts on every row whose ImageName starts with C, not only C209 to
                 ' C216. Selections made on other pages are therefore cancelled too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf i = 7 Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves the form open and the selections unchanged.
                 Exit Try
             End If

@@ -505,16 +505,15 @@ Public Class Yog28
   Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
     Try
 
-      Dim val As String
-      val = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-      ' MsgBox returns a MsgBoxResult, where Yes is 6 and No is 7. Choosing No leaves every
-      ' selection in place.
-      If val = 6 Then
+      Dim answer As String
+      answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+      ' MsgBox returns a MsgBoxResult. Choosing No leaves every selection in place.
+      If answer = vbYes Then
         ' This clears Stts on every row whose ImageName starts with C, not only the eight on this
         ' page, so selections made on other pages with such names are cancelled too.
         executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
         Me.Close()
-      ElseIf val = 7 Then
+      ElseIf answer = vbNo Then
         Exit Sub
       End If
 

@@ -620,15 +620,15 @@ Public Class Yog29
         Try
             ' MsgBox returns a MsgBoxResult; it is held in a String here and compared with vbYes
             ' and vbNo below.
-            Dim str As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If str = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
 
                 ' Answering Yes resets Stts on every row whose ImageName starts with C, not just
                 ' this page's eight rows. Selections made on other pages are cleared as well.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
 
                 Me.Close()
-            ElseIf str = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

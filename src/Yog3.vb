@@ -503,15 +503,15 @@ Public Class Yog3
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim ab As String
-            ab = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
 
-            If ab = vbYes Then
+            If answer = vbYes Then
                 ' The pattern matches every ImageName starting with C, not only C17 to C24, so all
                 ' such rows are reset.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf ab = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No keeps the form open and leaves the database unchanged.
                 Exit Sub
             End If

@@ -374,16 +374,16 @@ Public Class Yog30
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim yn As String
-            yn = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            ' MsgBox returns a MsgBoxResult, where 6 is Yes and 7 is No. Any other result falls
-            ' through and leaves the page open.
-            If yn = 6 Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            ' MsgBox returns a MsgBoxResult. A result other than Yes or No falls through and leaves
+            ' the page open.
+            If answer = vbYes Then
                 ' This resets every row whose ImageName starts with C, not only the six pictures
                 ' on this page. Any other rows named that way lose their selection too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf yn = 7 Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

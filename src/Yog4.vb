@@ -471,12 +471,12 @@ Public Class Yog4
     ''' The X button asks first, then cancels all selections and closes the page.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim W As String
+        Dim answer As String
         Try
-            W = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
             ' Only Yes clears anything. No, or any other answer, leaves Stts unchanged and the
             ' page open.
-            If W = vbYes Then
+            If answer = vbYes Then
                 ' This resets every row whose ImageName starts with C, not only C25 to C32.
                 ' Selections on any other page that uses C-prefixed image names are cancelled as
                 ' well.
@@ -484,7 +484,7 @@ Public Class Yog4
                 ' Calling Me.Close here, or from Previous and Next, does not run this handler.
                 ' That is why only the X button clears selections.
                 Me.Close()
-            ElseIf W = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
         Catch ex As Exception

@@ -495,16 +495,16 @@ Public Class Yog5
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim Msg As String
+            Dim answer As String
             ' A No answer leaves every selection and the form as they are.
-            Msg = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If Msg = MsgBoxResult.Yes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = MsgBoxResult.Yes Then
                 ' LIKE 'C%' matches every ImageName starting with C, not only C33 to C40. So this
                 ' also clears selections made on the other screens.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 ' Closes only this form. No other screen is opened.
                 Me.Close()
-            ElseIf Msg = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 Exit Sub
             End If
         Catch ex As Exception

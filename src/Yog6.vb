@@ -609,15 +609,15 @@ Public Class Yog6
         Try
             ' Closing with X discards every stored selection, so the user is asked first.
             ' Answering No leaves both the screen and the database unchanged.
-            Dim ch As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ch = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' ImageName like 'C%' matches every row whose ImageName starts with C, not only
                 ' C41 to C48, so all those selections are reset together. The X button is the only
                 ' place on this screen that clears them all. Leaving through Previous or Next
                 ' keeps them stored.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf ch = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

@@ -537,17 +537,17 @@ Public Class Yog7
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
 
-            Dim i As String
+            Dim answer As String
             ' Only Yes clears the stored selections and closes. No returns with the page and the
             ' database unchanged.
-            i = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern 'C%' targets every ImageName starting with C, not only C49 to C56,
                 ' so this also clears lines selected on other pages. Previous and Next never touch
                 ' Stts, so selections carry across pages until this runs.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 

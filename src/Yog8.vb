@@ -502,17 +502,17 @@ Public Class yog8
     ''' Unlike Previous and Next, closing here cancels selections, and only after the user confirms.
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnClose.Click
-        Dim ans As String
+        Dim answer As String
         Try
-            ans = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If ans = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' The pattern matches every row whose ImageName begins with C, not only C57 to
                 ' C64, so all such selections are cleared together.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 ' The form closes only after the update succeeds. If it throws, the message is
                 ' shown and the page stays open.
                 Me.Close()
-            ElseIf ans = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves both the page and the saved selections as they are.
                 Exit Sub
             End If

@@ -531,15 +531,15 @@ Public Class Yog9
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim res As String
-            res = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
-            If res = vbYes Then
+            Dim answer As String
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", vbYesNo)
+            If answer = vbYes Then
                 ' Resets Stts for every row whose ImageName starts with C. That covers more than
                 ' C65 to C72: any other row with such a name is reset too. The checkboxes here are
                 ' not updated, because the form closes right after.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf res = vbNo Then
+            ElseIf answer = vbNo Then
                 ' Answering No leaves both the selections and the screen unchanged.
                 Exit Sub
             End If

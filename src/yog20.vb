@@ -545,13 +545,13 @@ Public Class yog20
     ''' </summary>
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim PKself As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If PKself = vbYes Then
+            Dim answer As String = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Clears Stts on every row whose ImageName starts with C, not just C153 to C160.
                 ' Selections on other pages that use such names are cancelled too.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf PKself = vbNo Then
+            ElseIf answer = vbNo Then
                 ' On No, the page stays open and nothing in the database changes.
                 Exit Sub
             End If

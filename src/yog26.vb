@@ -571,17 +571,17 @@ Public Class yog26
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClose.Click
         Try
-            Dim i As String
+            Dim answer As String
             ' The form has no border, so this button is the only close button it offers. Choosing
             ' No returns without touching the database, and every choice stays in place.
-            i = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
-            If i = vbYes Then
+            answer = MsgBox("If You Close This Page, All Selected Yog Lines Will Be Cancelled. Do You Wish To Exit This Page ?", MsgBoxStyle.YesNo)
+            If answer = vbYes Then
                 ' Resets every row whose ImageName starts with C, not only C201 to C208, so
                 ' choices held in any other C-named rows are cancelled too. Previous and Next
                 ' leave Stts as it is, which is how choices survive paging.
                 executereader("update PalmMaster Set Stts=No Where ImageName like 'C%'")
                 Me.Close()
-            ElseIf i = vbNo Then
+            ElseIf answer = vbNo Then
                 Exit Sub
             End If
 
