@@ -35,8 +35,9 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Leaves the result in the shared MyReader for the caller to read next. Each call opens its
-    ''' own connection, so an earlier reader that is still open does not block this one.
+    ''' Leaves the result in the shared MyReader for the caller to read next, or Nothing when the
+    ''' query fails. Each call opens its own connection, so an earlier reader that is still open
+    ''' does not block this one.
     ''' </summary>
     Sub executereader(ByVal sql As String)
         Try
@@ -46,6 +47,7 @@ Module Module1
             MyReader = cmd.ExecuteReader
         Catch ex As Exception
             MsgBox(ex.Message)
+            MyReader = Nothing
         End Try
     End Sub
 

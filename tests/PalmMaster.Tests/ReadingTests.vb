@@ -115,6 +115,17 @@ Public Class ReadingTests
     End Sub
 
     <Test, Apartment(Threading.ApartmentState.STA)>
+    Public Sub AFailedQueryLeavesNoEarlierResultForTheScreenToRead()
+        Harness.Start()
+        Module1.executereader("select ID from PalmMaster where ImageName in ('P1','P2')")
+        Module1.MyReader.Read()
+        Harness.Answer("OK")
+        Module1.executereader("select ID from NoSuchTable")
+        Assert.That(Harness.Messages.Count, [Is].EqualTo(1), "the failure is shown")
+        Assert.That(Module1.MyReader, [Is].Null, "the earlier query's reader is not left to read")
+    End Sub
+
+    <Test, Apartment(Threading.ApartmentState.STA)>
     Public Sub WithHindiCheckedAPictureShowsItsHindiHeadingAndText()
         Dim main = Harness.Start()
         main.HindiToolStripMenuItem.PerformClick()

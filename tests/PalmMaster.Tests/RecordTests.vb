@@ -95,6 +95,7 @@ Public Class RecordTests
         Assert.That(Count("select count(*) from PrintMaster where CustomerID=1 and PalmMasterID in (20,21)"), [Is].EqualTo(2))
         Assert.That(Count("select count(*) from PrintMaster where CustomerID=1"), [Is].EqualTo(2))
 
+        main.LifeLineToolStripMenuItem.PerformClick()
         main.OpenToolStripMenuItem1.PerformClick()
         Dim open = F.OpenCstmrDtl
         Assert.That(open.ComboBox1.Text, [Is].EqualTo("1"))
@@ -105,6 +106,7 @@ Public Class RecordTests
         Assert.That(Count("select count(*) from PalmMaster where Stts=1 and ID in (30,940)"), [Is].EqualTo(2))
         Assert.That(Count("select count(*) from PalmMaster where Stts=1"), [Is].EqualTo(2))
         Assert.That(main.Text, [Is].EqualTo("Palm Master [Meena]"))
+        Assert.That(main.MdiChildren, [Is].Empty, "the reading screen open before Open is closed")
         Assert.That(Harness.Scalar("select ID from LastPerson where TtlId=3"), [Is].EqualTo("2"))
     End Sub
 
